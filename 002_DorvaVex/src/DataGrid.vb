@@ -1,0 +1,69 @@
+''' <summary>
+''' Raises function keys to the owning form through the Inner events.
+''' </summary>
+Public Class DataGrid
+    Inherits System.Windows.Forms.DataGrid
+    Public Event InnerKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Public Event InnerKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Public Event InnerKeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+
+    Public Sub New()
+        MyBase.New()
+
+    End Sub
+
+
+    Public Overridable ReadOnly Property CurrentRow() As DataRow
+        Get
+
+        End Get
+    End Property
+
+
+    Public Sub DebugDebug()
+    End Sub
+
+    Public Sub F10Down(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+
+
+    Public Overridable ReadOnly Property RowCount() As Integer
+        Get
+            ' Counts rows through the binding manager for DataSource and DataMember, so a data
+            ' source must be bound.
+            Return BindingContext(Me.DataSource, Me.DataMember).Count
+        End Get
+    End Property
+
+
+    Public Property RowSelectMode() As Boolean
+
+        '行選択機能
+        Get
+        End Get
+        Set(ByVal Value As Boolean)
+
+        End Set
+    End Property
+
+    Private Sub DataGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' F5, F11 and F12 all raise InnerKeyUp, even on key down. Handlers must listen to
+        ' InnerKeyUp.
+        If e.KeyCode = Keys.F5 Then
+            RaiseEvent InnerKeyUp(Me, e)
+        ElseIf e.KeyCode = Keys.F11 Then
+            RaiseEvent InnerKeyUp(Me, e)
+        ElseIf e.KeyCode = Keys.F12 Then
+            RaiseEvent InnerKeyUp(Me, e)
+        End If
+    End Sub
+
+
+    Private Sub DataGrid_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+        ' Reselects the current row on every repaint so it stays highlighted. -1 means no current
+        ' row.
+        If CurrentRowIndex >= 0 Then
+            Me.Select(CurrentRowIndex)
+        End If
+    End Sub
+End Class

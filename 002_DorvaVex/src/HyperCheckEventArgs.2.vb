@@ -1,0 +1,1 @@
+Public Delegate Sub HyperCheckedLeaveEventHandler(ByVal sender As Object, ByVal e As HyperCheckedLeaveArgs)

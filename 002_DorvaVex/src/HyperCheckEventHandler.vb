@@ -1,0 +1,1 @@
+Public Delegate Sub HyperCheckEventHandler(ByVal sender As Object, ByVal e As HyperCheckEventArgs)
