@@ -8,6 +8,28 @@ Public Enum InputType As Integer
     Number = 6                      '数値
     FreeDateDay = 7
     FreeYearManth = 8
+    '別名（画面ごとの呼び名）
+    YM1 = DateDay
+    SEIREKI = FreeYearManth
+    WAREKI = FreeDateDay
+    YMD1 = Number
+    [Default] = All
+    Text = All
+    None = All
+    Var = All
+    User = All
+    NoConvert = All
+    EUCData = All
+    KatakanaHalf = All
+    全角 = All
+    半角英数字 = AlphabetDigit
+    Int = Number
+    Numeric = Number
+    HalfNumeric = Number
+    NumData = Number
+    SeirekiYMD = DateDay
+    P_Date = DateDay
+    FromToMonth = FreeYearManth
 End Enum
 '日付型分け　yyyy-MM-dd　
 Public Enum DateFormatType As Integer
@@ -18,6 +40,7 @@ Public Enum DatabaseProduct As Integer
     Access = 1
     Oracle = 2
     MySQL = 3
+    ms_JET = Access
 End Enum
 Public Enum LengthType
     Strings = 0

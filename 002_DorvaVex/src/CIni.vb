@@ -56,6 +56,7 @@ Public Shared Function GetPrivateProfileString( _
     End Property
 
     Public Function Read(ByVal ItemName As String) As String
+        Read = Read(Section, ItemName)
     End Function
 
     Public Function Read(ByVal SectionName As String , ByVal ItemName As String) As String
@@ -70,6 +71,7 @@ Public Shared Function GetPrivateProfileString( _
     End Function
 
     Public Shared Function Read(ByVal SectionName As String , ByVal ItemName As String , ByVal IniName As String) As String
+        Read = Read(SectionName, ItemName, IniName, False)
     End Function
 
     Public Shared Function Read(ByVal SectionName As String , ByVal ItemName As String , ByVal IniName As String, ByVal MustExists As Boolean) As String
@@ -110,10 +112,13 @@ Public Shared Function GetPrivateProfileString( _
         End Set
     End Property
 
+    Private _Section As String
     Public Property Section() As String
         Get
+            Section = _Section
         End Get
         Set(ByVal Value As String)
+            _Section = Value
         End Set
     End Property
 End Class

@@ -78,6 +78,10 @@ Public Class DataBase
 
     Public Shared Function Execute(ByVal SQL As String, ByVal Cn As System.Data.IDbConnection) As Integer
 
+        Dim sqlCmd As IDbCommand = Cn.CreateCommand
+        sqlCmd.CommandText = SQL
+        If Cn.State <> ConnectionState.Open Then Cn.Open()
+        Execute = sqlCmd.ExecuteNonQuery()
 
     End Function
 

@@ -75,6 +75,32 @@ Public Enum OperationMode
 
     Show
 
+    Sample
+    LookUp
+    AddCancel
+
+    '別名（画面ごとの呼び名）
+    Modify = Edit
+    Delete = Del
+    Browse = CopyAdd
+    [New] = Add
+    Copy = CopyAdd
+    PRN = Print
+    Insert = Add
+    Update = Edit
+    Normal = ModeNothing
+    新規 = Add
+    訂正 = Edit
+    削除 = Del
+    初期 = ModeNothing
+    印刷 = Print
+    Modefy = Edit
+    NON_SELECT = ModeNothing
+    ModeSelect = ModeNothing
+    NewRegist = Add
+    SearchRegist = Show
+    ModelRegist = CopyAdd
+    Disp = Edit
 
 End Enum
 #End Region
