@@ -1,5 +1,6 @@
 Option Strict Off
 Option Explicit On
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmENTRY001
     Inherits IXTADOR.FormBase
 #Region "Windows フォーム デザイナで生成されたコード "
@@ -1241,4 +1242,29 @@ Partial Public Class frmENTRY001
 
 End Sub
 #End Region
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lblKensu As System.Windows.Forms.Label
+    Friend WithEvents DataGridTextBoxColumn1 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn2 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn3 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn4 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn5 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn6 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn7 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents DataGridTextBoxColumn9 As System.Windows.Forms.DataGridTextBoxColumn
+    Friend WithEvents cmdB7 As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents cmdB6 As System.Windows.Forms.Button
+    Friend WithEvents cmdB5 As System.Windows.Forms.Button
+    Friend WithEvents cmdB4 As System.Windows.Forms.Button
+    Friend WithEvents cmdB3 As System.Windows.Forms.Button
+    Friend WithEvents cmdB2 As System.Windows.Forms.Button
+    Friend WithEvents cmdB1 As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox45 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox44 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox47 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 End Class

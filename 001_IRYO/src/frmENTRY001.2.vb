@@ -350,13 +350,6 @@ Partial Public Class frmENTRY001
 
 	End Sub
 
-	Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-		frmImp.ShowInTaskbar = False
-		frmImp.ShowDialog()
-
-	End Sub
-
 	Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 		Dim Frm As New IRYO.frmMASTER007
@@ -450,5 +443,37 @@ Partial Public Class frmENTRY001
 			txtKEIKA.Text &= IIf(txtKEIKA.Text = "", "", " ") & g_Text
 		End If
 	End Sub
+
+	''' <summary>
+	''' 紹介先を紹介先マスタ（ISHI_T）に登録します。コードは最大値＋1（紹介先マスタの新規作成と同じ）。
+	''' </summary>
+	Private Function fncInsSyokaiMST(ByVal strName As String, ByVal strKa As String, ByVal strIshi As String, ByVal strKei1 As String, ByVal strKei2 As String) As Boolean
+		Dim cn As System.Data.OleDb.OleDbConnection = IXTADOR.ThisSystem.Connect
+		Try
+			cn.Open()
+			Dim dtNow As Date = DataBase.GetServerDateTime(cn)
+			Dim cmd As New System.Data.OleDb.OleDbCommand("SELECT Max(CODE) FROM ISHI_T", cn)
+			Dim maxCode As Object = cmd.ExecuteScalar()
+			cmd.CommandText = "INSERT INTO ISHI_T (CODE, IRYONAME, KA, ISHI, KEI1, KEI2, TOUROKU_H, TOUROKU_J, SHUUSEI_H, SHUUSEI_J) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
+			cmd.Parameters.AddWithValue("@CODE", If(IsDBNull(maxCode) OrElse maxCode Is Nothing, 0L, CLng(maxCode)) + 1)
+			cmd.Parameters.AddWithValue("@IRYONAME", strName)
+			cmd.Parameters.AddWithValue("@KA", strKa)
+			cmd.Parameters.AddWithValue("@ISHI", strIshi)
+			cmd.Parameters.AddWithValue("@KEI1", strKei1)
+			cmd.Parameters.AddWithValue("@KEI2", strKei2)
+			cmd.Parameters.AddWithValue("@TOUROKU_H", CLng(dtNow.ToString("yyyyMMdd")))
+			cmd.Parameters.AddWithValue("@TOUROKU_J", CLng(dtNow.ToString("HHmmss")))
+			cmd.Parameters.AddWithValue("@SHUUSEI_H", CLng(dtNow.ToString("yyyyMMdd")))
+			cmd.Parameters.AddWithValue("@SHUUSEI_J", CLng(dtNow.ToString("HHmmss")))
+			cmd.ExecuteNonQuery()
+			Message.Show("000014", "医療機関:" & strName & " 医師:" & strIshi)
+			Return True
+		Catch ex As Exception
+			Message.Show("000004", Err.Description)
+			ErrorCenter(ex)
+		Finally
+			cn.Close()
+		End Try
+	End Function
 
 End Class

@@ -300,7 +300,7 @@ Partial Public Class frmENTRY001
 
 
 #Region "Servants"
-    Private WithEvents Servants As DorvaVex.ShadowServants
+    Private WithEvents Servants As New DorvaVex.ShadowServants
     Private Sub Servants_GotError(ByVal sender As Object, ByVal e As DorvaVex.ShadowServantsGotErrorArgs) Handles Servants.GotError
         Message.Show()
         Message.Focus()

@@ -17,7 +17,7 @@ Partial Public Class frmMASTER004
 
 #Region "変数定義"
 
-	Private WithEvents Servants As DorvaVex.ShadowServants
+	Private WithEvents Servants As New DorvaVex.ShadowServants
 	Private _UIPhase As UIPhaseEnum
 
 #End Region
@@ -242,7 +242,7 @@ Partial Public Class frmMASTER004
 				count = DorvaVex.DataBase.ExecuteScalar("COUNT(*)", "TU04_DOCTOR_TABLE", "TU04_DOCTOR_CODE = " & CLng(Me.txtISI_Code.Text), IXTADOR.ThisSystem.Connect)
 
 				If count <> 0 Then
-					Call IXTADOR.Message.Show("000011", "", "", IXTADOR.Message.Control(sender))
+					DorvaVex.MessageBase.Control = sender : Call IXTADOR.Message.Show("000011")
 					e.Cancel = True   'キャンセル
 					Exit Sub
 				End If
@@ -255,7 +255,7 @@ Partial Public Class frmMASTER004
 			If UIPhase = UIPhaseEnum.Key Or Mode = IXTADOR.OperationMode.削除 Then
 				If Mode <> IXTADOR.OperationMode.新規 Then
 					If Not DataSet(Me.txtISI_Code.Text) Then
-						Call IXTADOR.Message.Show("000001", "", "", IXTADOR.Message.Control(sender))
+						DorvaVex.MessageBase.Control = sender : Call IXTADOR.Message.Show("000001")
 						e.Cancel = True   'キャンセル
 						Exit Sub
 					End If

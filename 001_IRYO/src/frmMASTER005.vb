@@ -8,7 +8,7 @@ Partial Public Class frmMASTER005
 
 #Region "Variable declarations"
 
-    Private WithEvents Servants As DorvaVex.ShadowServants
+    Private WithEvents Servants As New DorvaVex.ShadowServants
 
 #End Region
 

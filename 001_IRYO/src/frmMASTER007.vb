@@ -6,7 +6,7 @@ Imports System.Data.OleDb
 Partial Public Class frmMASTER007
     Inherits IXTADOR.FormBase
 
-    Private WithEvents Servants As ShadowServants
+    Private WithEvents Servants As New ShadowServants
     Private WithEvents clsTextBox1Furi As IMEComp.Furigana
     Private WithEvents clsComboBox1Furi As IMEComp.Furigana
 #Region "定数"

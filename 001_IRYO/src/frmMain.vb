@@ -15,12 +15,12 @@ Partial Public Class frmMain
 #Region "コンテキスト"
     Private WithEvents clsTextBox1Furi As IMEComp.Furigana
     Private WithEvents clsComboBox1Furi As IMEComp.Furigana
-    Private WithEvents Servants As ShadowServants      '入力制御クラスのコレクション
+    Private WithEvents Servants As New ShadowServants      '入力制御クラスのコレクション
 
 #End Region
 
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             Text = "診断書作成ソフト(Ver5.8)"
@@ -49,6 +49,12 @@ Partial Public Class frmMain
             InputControl_SetUp()
 
             Program_ID = ProgramID
+            F1Text = "バックアップ"
+            F10Text = "取消"
+            F10Button.Visible = True
+            F11Text = "マスタメンテ"
+            F11Button.Visible = True
+            F12Text = "終了"
 
             UIPhase = UIPhaseEnum.ModeSelect
             F1Button.Focus()
@@ -186,7 +192,7 @@ Partial Public Class frmMain
 
     End Function
 
-    Private Sub frmENTRY001_F1Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F1Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F1Process
         Try
 
 
@@ -194,7 +200,7 @@ Partial Public Class frmMain
             If Message.Confirm("000006", "データベースをバックアップ") = DialogResult.No Then Exit Sub
 
             If fncDataOut() Then
-                MsgBox("バックアップが完了しました。", MsgBoxStyle.Information)
+                MsgBox("バックアップが完了しました。" & vbCrLf & BackupFileName, MsgBoxStyle.Information)
             End If
 
 
@@ -206,7 +212,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmENTRY001_F10Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F10Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F10Process
 
 
 
@@ -242,7 +248,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub frmMain_F12Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_F12Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F12Process
 
         Try
 
@@ -269,7 +275,7 @@ Partial Public Class frmMain
         Call Message.Focus()
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             Dim clickedCtrl As Control
@@ -284,7 +290,7 @@ Partial Public Class frmMain
                     txtAddress.Select(txtAddress.Text.Length, 0)
                 ElseIf clickedCtrl.Name = "txtCode" Then
                     Call txtCode_KeyPress(sender, Nothing)
-                ElseIf clickedCtrl.Name = "cmd年号" Or clickedCtrl.Name = "txtYY" Or clickedCtrl.Name = "txtMM" Or clickedCtrl.Name = "txtDD" Then
+                ElseIf clickedCtrl.Name = "cmb年号" Or clickedCtrl.Name = "txtYY" Or clickedCtrl.Name = "txtMM" Or clickedCtrl.Name = "txtDD" Then
                     Call txtBirthDay_Leave()
                 End If
             End If
@@ -299,7 +305,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub Form1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Form1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = vbCr Then
             ' KeyDown has already moved focus, so the carriage return is swallowed here and never
             ' reaches the control.
@@ -308,7 +314,16 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtKanjaCode_Check(ByVal sender As System.Object, ByVal e As DorvaVex.HyperCheckEventArgs)
+        ' An empty number shows nothing and keeps the focus in the box.
+        If Trim(txtCode.Text) = "" Then Exit Sub
+        fncDispKanjya()
+    End Sub
 
+    ''' <summary>
+    ''' 患者番号でEnter：番号の患者を表示します（登録のない番号なら新規登録）。
+    ''' </summary>
+    Private Sub txtCode_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+        Call txtKanjaCode_Check(txtCode, New DorvaVex.HyperCheckEventArgs(False, False))
     End Sub
 
 #Region "画面制御"
@@ -727,7 +742,7 @@ ErrPro:
         End If
     End Sub
 
-    Private Sub cmbClr_Click(sender As Object, e As EventArgs)
+    Private Sub cmbClr_Click(sender As Object, e As EventArgs) Handles cmbClr.Click
         ' When a new patient is being entered, unsaved input is only dropped after confirmation.
         If F_New Then
             If MsgBox("患者登録中ですが保存せずに終了します。" & vbCrLf & "よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.No Then
@@ -799,7 +814,7 @@ ErrPro:
         dr.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles cmbMst4.Click
         Dim MyFRM As New frmMASTER005
         MyFRM.ShowInTaskbar = False
         MyFRM.ShowDialog()
@@ -809,5 +824,254 @@ ErrPro:
         ' Nothing here resets this colour when focus leaves.
         txtCode.BackColor = Color.FromArgb(255, 255, 192)
     End Sub
+
+    Private Sub txtBox_GotFocus(sender As Object, e As EventArgs) Handles txtAddress.GotFocus, txtJob.GotFocus, txtName.GotFocus, txtTel.GotFocus
+        CType(sender, Control).BackColor = Color.FromArgb(255, 255, 192)
+    End Sub
+
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        frmImp.ShowInTaskbar = False
+        frmImp.ShowDialog()
+
+    End Sub
+
+#Region "患者の表示と登録"
+
+    Private Const ProgramID As String = "IRYO100"
+    Private _UIPhase As UIPhaseEnum
+
+    ''' <summary>
+    ''' 新しい患者を登録中（まだ保存していない）
+    ''' </summary>
+    Private F_New As Boolean
+
+    ''' <summary>
+    ''' 文書作成画面（frmENTRY001）へ渡す：作成区分（1 新規作成 2 修正 3 参照作成）と文書番号
+    ''' </summary>
+    Public g_Mode As Integer
+    Public g_BnNO As String
+
+    ''' <summary>
+    ''' 最後に作ったバックアップファイル
+    ''' </summary>
+    Private BackupFileName As String
+
+    ''' <summary>
+    ''' 患者番号（txtCode）の患者を表示し、その文書を一覧します。登録のない番号なら新規登録を始め、
+    ''' 番号が空なら表示を消すだけです。
+    ''' </summary>
+    Private Sub fncDispKanjya()
+        Try
+            Dim code As String = Trim(txtCode.Text)
+            Dim KeepCode As String = txtCode.Text
+            ClearControls(GrpKanjya.Controls)
+            txtCode.Text = KeepCode
+            rbtMen.Checked = False
+            rbtWoman.Checked = False
+            F_New = False
+            fncDispBunsho(code)
+            If code = "" Then Exit Sub
+
+            Dim cmd As New OleDb.OleDbCommand("SELECT * FROM TK01_KANJYA WHERE TK01_KANJYA_NO = ?", ThisSystem.Connect())
+            cmd.Parameters.AddWithValue("@TK01_KANJYA_NO", code)
+            cmd.Connection.Open()
+            Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader()
+            If dr.Read() Then
+                txtName.Text = Nz(dr("TK01_NAME"), "")
+                txtKana.Text = Nz(dr("TK01_KANA_NAME"), "")
+                rbtMen.Checked = (Nz(dr("TK01_SEIBETSU"), "") = "1")
+                rbtWoman.Checked = (Nz(dr("TK01_SEIBETSU"), "") = "2")
+                If Len(Nz(dr("TK01_BIRTH"), "")) = 8 Then
+                    fncSirekiToWareki(CLng(dr("TK01_BIRTH")))
+                    txtBirthDay_Leave()
+                End If
+                txtPost.Text = Nz(dr("TK01_POST_NO"), "")
+                txtAddress.Text = Nz(dr("TK01_ADDRESS"), "")
+                txtTel.Text = Nz(dr("TK01_TEL"), "")
+                txtJob.Text = Nz(dr("TK01_JOB"), "")
+                Mode = OperationMode.Disp
+            Else
+                ' A number with no patient starts a new registration.
+                F_New = True
+                Mode = OperationMode.NewRegist
+            End If
+            dr.Close()
+            cmd.Connection.Close()
+
+            UIPhase = UIPhaseEnum.Body
+            fncKanjyaLock(1)
+            Button3.Visible = True
+        Catch ex As Exception
+            Message.Show("000004", Err.Description)
+            Call ThisSystem.ErrorCenter(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 患者の診療情報提供書を文書一覧（dgBunsho、テーブルスタイル TableBunsho）に表示します。
+    ''' </summary>
+    Private Sub fncDispBunsho(ByVal code As String)
+        Dim sql As String = "SELECT BUNSHO_NO, KANJYA_NO AS KANJA_NO" & _
+            ", Mid([KINYUBI],1,4) & ""/"" & Mid([KINYUBI],5,2) & ""/"" & Mid([KINYUBI],7,2) AS 記入日" & _
+            ", '診療情報提供書' AS 書類名, 1 AS 区分, SAKI_NAME, SAKI_ISHI" & _
+            " FROM TEIKYO_T WHERE KANJYA_NO = ? ORDER BY BUNSHO_NO DESC"
+        Dim cmd As New OleDb.OleDbCommand(sql, ThisSystem.Connect())
+        cmd.Parameters.AddWithValue("@KANJYA_NO", code)
+        Dim ds As New DataSet
+        Dim da As New OleDb.OleDbDataAdapter(cmd)
+        da.Fill(ds, "TableBunsho")
+        dgBunsho.DataSource = ds
+        dgBunsho.DataMember = "TableBunsho"
+    End Sub
+
+    ''' <summary>
+    ''' 一覧で選んでいる文書の番号。文書がなければ空。
+    ''' </summary>
+    Private Function SelectedBunsho() As String
+        If dgBunsho.DataSource Is Nothing OrElse dgBunsho.CurrentRowIndex < 0 Then Return ""
+        If dgBunsho.RowCount = 0 Then Return ""
+        Return dgBunsho.Item(dgBunsho.CurrentRowIndex, 0).ToString
+    End Function
+
+    ''' <summary>
+    ''' 保存：入力の規則（InputControl_SetUp）を確かめてから患者（TK01_KANJYA）を登録・更新します。
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            If Not Servants.IsValid() Then
+                Message.Show()
+                Message.Focus()
+                Exit Sub
+            End If
+            If fncSaveKanjya() Then
+                Message.Show("000014", "患者コード:" & txtCode.Text)
+                F_New = False
+                Mode = OperationMode.Disp
+            End If
+        Catch ex As Exception
+            Message.Show("000004", Err.Description)
+            Call ThisSystem.ErrorCenter(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 画面の患者を TK01_KANJYA に書き込みます（新規登録なら追加、それ以外は更新）。
+    ''' </summary>
+    Private Function fncSaveKanjya() As Boolean
+        Dim sql As String
+        If F_New Then
+            sql = "INSERT INTO TK01_KANJYA (TK01_NAME, TK01_KANA_NAME, TK01_SEIBETSU, TK01_BIRTH, TK01_POST_NO, TK01_ADDRESS, TK01_TEL, TK01_JOB, TK01_KANJYA_NO) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)"
+        Else
+            sql = "UPDATE TK01_KANJYA SET TK01_NAME = ?, TK01_KANA_NAME = ?, TK01_SEIBETSU = ?, TK01_BIRTH = ?, TK01_POST_NO = ?, TK01_ADDRESS = ?, TK01_TEL = ?, TK01_JOB = ? WHERE TK01_KANJYA_NO = ?"
+        End If
+        Dim cn As OleDb.OleDbConnection = ThisSystem.Connect()
+        cn.Open()
+        Dim tran As OleDb.OleDbTransaction = cn.BeginTransaction()
+        Try
+            Dim cmd As New OleDb.OleDbCommand(sql, cn, tran)
+            cmd.Parameters.AddWithValue("@TK01_NAME", txtName.Text)
+            cmd.Parameters.AddWithValue("@TK01_KANA_NAME", txtKana.Text)
+            ' 1 男 2 女, as the patient master stores it.
+            cmd.Parameters.AddWithValue("@TK01_SEIBETSU", If(rbtWoman.Checked, 2, 1))
+            txtBirthDay_Leave()
+            cmd.Parameters.AddWithValue("@TK01_BIRTH", If(txtBirthDay.Text = "", CObj(DBNull.Value), CLng(Format(CDate(txtBirthDay.Text), "yyyyMMdd"))))
+            cmd.Parameters.AddWithValue("@TK01_POST_NO", txtPost.Text)
+            cmd.Parameters.AddWithValue("@TK01_ADDRESS", txtAddress.Text)
+            cmd.Parameters.AddWithValue("@TK01_TEL", txtTel.Text)
+            cmd.Parameters.AddWithValue("@TK01_JOB", txtJob.Text)
+            cmd.Parameters.AddWithValue("@TK01_KANJYA_NO", txtCode.Text)
+            cmd.ExecuteNonQuery()
+            tran.Commit()
+            Return True
+        Catch ex As Exception
+            tran.Rollback()
+            Throw
+        Finally
+            cn.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' データベースのファイルを同じフォルダにバックアップします（名前に日時を付けます）。
+    ''' </summary>
+    Private Function fncDataOut() As Boolean
+        Dim MDB As String = DorvaVex.CIni.Read("ACCESS", "MDB_NAME", ThisSystem.Ini.FileName, False)
+        If Not IO.Path.IsPathRooted(MDB) Then MDB = IO.Path.Combine(Application.StartupPath, MDB)
+        BackupFileName = IO.Path.Combine(IO.Path.GetDirectoryName(MDB), IO.Path.GetFileNameWithoutExtension(MDB) & "_" & Now.ToString("yyyyMMddHHmmss") & IO.Path.GetExtension(MDB))
+        IO.File.Copy(MDB, BackupFileName, True)
+        Return True
+    End Function
+
+#End Region
+
+#Region "文書"
+
+    ''' <summary>
+    ''' 文書作成画面を開き、閉じたら一覧を読み直します。
+    ''' </summary>
+    Private Sub fncOpenBunsho(ByVal intMode As Integer, ByVal strBunshoNo As String)
+        g_Mode = intMode
+        g_BnNO = strBunshoNo
+        Dim frm As New frmENTRY001
+        frm.ShowInTaskbar = False
+        frm.ShowDialog()
+        fncDispBunsho(Trim(txtCode.Text))
+    End Sub
+
+    ''' <summary>
+    ''' 新規作成：書類の種類を選び、診療情報提供書なら新しい文書を作ります。
+    ''' </summary>
+    Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
+        Dim frm As New frmPkbn
+        frm.p_KBN = 1
+        ' frmPkbn keeps the kind it was given (ENUM_PKBN_RESALT) in cPrintResalt.PrintResalt.
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_Cancel, ENUM_PRINT_RESALT)
+        frm.ShowInTaskbar = False
+        frm.ShowDialog()
+        If CType(cPrintResalt.PrintResalt, ENUM_PKBN_RESALT) = ENUM_PKBN_RESALT.RESALT_SYURUI1 Then
+            fncOpenBunsho(1, "")
+        End If
+    End Sub
+
+    Private Sub dgBunsho_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgBunsho.DoubleClick
+        If SelectedBunsho() <> "" Then fncOpenBunsho(2, SelectedBunsho())
+    End Sub
+
+    Private Sub cmdCp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCp.Click
+        If SelectedBunsho() <> "" Then fncOpenBunsho(3, SelectedBunsho())
+    End Sub
+
+    ''' <summary>
+    ''' 削除：選んだ文書を確認のうえ削除します。
+    ''' </summary>
+    Private Sub cmdDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDel.Click
+        Try
+            Dim no As String = SelectedBunsho()
+            If no = "" Then Exit Sub
+            If Message.Confirm("000006", "削除") = DialogResult.No Then Exit Sub
+            Dim cmd As New OleDb.OleDbCommand("DELETE FROM TEIKYO_T WHERE BUNSHO_NO = ?", ThisSystem.Connect())
+            cmd.Parameters.AddWithValue("@BUNSHO_NO", CLng(no))
+            cmd.Connection.Open()
+            cmd.ExecuteNonQuery()
+            cmd.Connection.Close()
+            Message.Show("000016", "文書番号:" & no)
+            fncDispBunsho(Trim(txtCode.Text))
+        Catch ex As Exception
+            Message.Show("000004", Err.Description)
+            Call ThisSystem.ErrorCenter(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' F11 マスタメンテ：マスタメンテのメニューを開き、閉じたら医療機関と医師を読み直します。
+    ''' </summary>
+    Private Sub frmMain_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
+        Dim frm As New frmIRYOMENU_SUB
+        frm.ShowInTaskbar = False
+        frm.ShowDialog()
+    End Sub
+
+#End Region
 
 End Class

@@ -4,7 +4,7 @@ Imports GrapeCity.ActiveReports.Document.Section
 Imports DorvaVex.Corundum
 Imports IXTADOR
 
-Public Class rptENTRY002
+Partial Public Class rptENTRY001
 
     ''' <summary>
     ''' Only the NoData handler sets this, so it turns True when the source yields no records.

@@ -394,21 +394,27 @@ Cont_inpCheck:
 
     End Function
 
+    ''' <summary>
+    ''' Registers the control with no rule: it may be empty and has no length limit.
+    ''' </summary>
     Public Function Add(ByVal MasterControl As Control) As Integer
-
+        Dim oServant As New ShadowServant(MasterControl)
+        oServant.AllowEmpty = True
+        oServant.Length = Integer.MaxValue
+        Return Add(oServant)
     End Function
     Public Function Add(ByVal MasterControl As Control, ByVal Length As Integer) As Integer
-
+        Return Add(New ShadowServant(MasterControl, Length))
     End Function
     Public Function Add(ByVal MasterControl As Control, ByVal Length As Integer, ByVal InputType As InputType) As Integer
-
+        Return Add(New ShadowServant(MasterControl, Length, InputType))
     End Function
 
     Public Function Add(ByVal MasterControl As Control, ByVal Length As Integer, ByVal InputType As InputType, ByVal CheckEvent As HyperCheckEventHandler)
-
+        Return Add(New ShadowServant(MasterControl, Length, InputType, CheckEvent))
     End Function
     Public Function Add(ByVal MasterControl As Control, ByVal Length As Integer, ByVal InputType As InputType, ByVal CheckEvent As HyperCheckEventHandler, ByVal CheckedLeaveEvent As HyperCheckedLeaveEventHandler)
-
+        Return Add(New ShadowServant(MasterControl, Length, InputType, CheckEvent, CheckedLeaveEvent))
     End Function
 
     '追加
@@ -457,7 +463,7 @@ Cont_inpCheck:
     ''' Nothing gives DateTime.MinValue. Reiwa text is rewritten to Heisei before CDate, and
     ''' CDate throws on text it cannot parse.
     ''' </summary>
-    Public Function MWCDate(ByVal obj As Object) As DateTime
+    Public Shared Function MWCDate(ByVal obj As Object) As DateTime
         ''***********************************************************
         ''機能      : 和暦対応関数(CDate)
         ''名前      : MWCDate
@@ -531,7 +537,7 @@ Cont_inpCheck:
     ''' Example: "R1/05/01" becomes "H31/05/01". If the text has no era prefix or no digits, the
     ''' original string is returned unchanged, with its full-width digits kept.
     ''' </summary>
-    Private Function fncGengouReplace(ByVal vDate As String) As String
+    Private Shared Function fncGengouReplace(ByVal vDate As String) As String
         ''***********************************************************
         ''機能      : 和暦表記（元号部分）を平成に転換
         ''名前      : fncGengouReplace

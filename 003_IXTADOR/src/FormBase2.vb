@@ -148,6 +148,22 @@ Public Class FormBase2
             Return btn12
         End Get
     End Property
+    <Category("Functionキー")> _
+    <System.ComponentModel.Browsable(False)> _
+    Public ReadOnly Property F11Button() As System.Windows.Forms.Button
+        Get
+            Return btn11
+        End Get
+    End Property
+    <Category("Functionキー")> _
+    Public Property F11Text() As String
+        Get
+            Return btn11.Text
+        End Get
+        Set(ByVal Value As String)
+            btn11.Text = Value
+        End Set
+    End Property
     ''' <summary>
     ''' Applies to the button only. The matching lblF label keeps its own font.
     ''' </summary>
@@ -209,7 +225,7 @@ Public Class FormBase2
     Private Sub btn10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn10.Click
         RaiseEvent F10Process(sender, e)
     End Sub
-    Private Sub btn11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn11.Click
         RaiseEvent F11Process(sender, e)
     End Sub
     Private Sub btn12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn12.Click

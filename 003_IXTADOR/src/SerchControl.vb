@@ -67,8 +67,6 @@ Public Class SeachControl
         t.InvokeMember("ShowInTaskbar", Reflection.BindingFlags.SetProperty, Nothing, o, New Object() {False})
 
         Dim ans As Object = t.InvokeMember("ShowDialog", Reflection.BindingFlags.InvokeMethod, Nothing, o, Nothing)
-        Console.WriteLine(ans)
-        Console.ReadLine()
 
     End Sub
 
@@ -85,8 +83,8 @@ End Class
 ''' </summary>
 Public Class SeachRresult
     Public Shared Col As New Collection
-    Public Shared SeachNotCancel As Boolean
-    Public Shared Name As String
+    Public Shared Property SeachNotCancel As Boolean
+    Public Shared Property Name As String
 
     ''' <summary>
     ''' With no ItemName, the first item is returned, because Collection is 1-based. Otherwise the
@@ -107,8 +105,8 @@ Public Class SeachRresult
     End Property
 
 
-    Public Shared KA As String
-    Public Shared ISHI As String
+    Public Shared Property KA As String
+    Public Shared Property ISHI As String
     Public Shared KEI1 As String
     Public Shared KEI2 As String
 

@@ -34,6 +34,8 @@ Public Enum DateFormat
     ''' <remarks></remarks>
     WarekiYMD
 
+    YMD_S = WarekiYMD
+
 End Enum
 
 Public Enum OperationMode

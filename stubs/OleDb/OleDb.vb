@@ -74,10 +74,10 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub ChangeDatabase(ByVal databaseName As String)
         End Sub
 
-        ''' <summary>WAL lets one connection read while a transaction on another writes, as Jet does.</summary>
+        ''' <summary>A connection waits up to 10 s while another one writes, as Jet waits on its locks.</summary>
         Public Overrides Sub Open()
             Inner.Open()
-            Using cmd As New SqliteCommand("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=10000;", Inner)
+            Using cmd As New SqliteCommand("PRAGMA busy_timeout=10000;", Inner)
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
