@@ -314,8 +314,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub txtKanjaCode_Check(ByVal sender As System.Object, ByVal e As DorvaVex.HyperCheckEventArgs)
-        ' An empty number shows nothing and keeps the focus in the box.
-        If Trim(txtCode.Text) = "" Then Exit Sub
+        ' An empty number shows nothing; the patient on screen (g_svKanid) is not shown again, so
+        ' the save's checks keep what was typed.
+        If Trim(txtCode.Text) = "" Or Trim(txtCode.Text) = g_svKanid Then Exit Sub
         fncDispKanjya()
     End Sub
 
@@ -870,6 +871,7 @@ ErrPro:
             rbtMen.Checked = False
             rbtWoman.Checked = False
             F_New = False
+            g_svKanid = code
             fncDispBunsho(code)
             If code = "" Then Exit Sub
 
