@@ -3,8 +3,6 @@ Option Explicit On
 
 Imports DorvaVex
 Imports DorvaVex.CorundumWindows
-Imports DorvaVex.CorundumSqlEngine
-Imports DorvaVex.CorundumSystemEngine
 Imports IXTADOR
 
 Public Class frmBUNSHO_Search

@@ -368,7 +368,9 @@ Partial Public Class frmENTRY001
 			MsgBox("担当医師を入力してください", MsgBoxStyle.Information)
 			txtSAKI_ISHI.Focus()
 		Else
-			fncInsSyokaiMST(txtSAKI_NAME.Text, cmbSAKI_KA.Text, txtSAKI_ISHI.Text, cmbKEI1.Text, cmbKEI2.Text)
+			If fncInsSyokaiMST(txtSAKI_NAME.Text, cmbSAKI_KA.Text, txtSAKI_ISHI.Text, cmbKEI1.Text, cmbKEI2.Text) Then
+				Message.Show("000014", "医療機関:" & txtSAKI_NAME.Text & " 医師:" & txtSAKI_ISHI.Text)
+			End If
 		End If
 	End Sub
 
@@ -380,7 +382,7 @@ Partial Public Class frmENTRY001
 	''' g_Text is loaded with the field's text and read back after the dialog. If it is not empty,
 	''' it is appended, with a space only when the field already has text.
 	''' </summary>
-	Private Sub cmdB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB1.Click
 		g_Mst = 1
 		g_Text = txtBYOMEI.Text
 		frmMST.ShowDialog()
@@ -389,7 +391,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB2.Click
 		g_Mst = 2
 		g_Text = txtMOKUTEKI.Text
 		frmMST.ShowDialog()
@@ -398,7 +400,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB3.Click
 		g_Mst = 3
 		g_Text = txtREKI.Text
 		frmMST.ShowDialog()
@@ -407,7 +409,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB4.Click
 		g_Mst = 4
 		g_Text = txtBYOJO.Text
 		frmMST.ShowDialog()
@@ -416,7 +418,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB5.Click
 		g_Mst = 5
 		g_Text = txtSYOHO.Text
 		frmMST.ShowDialog()
@@ -425,7 +427,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB6.Click
 		g_Mst = 6
 		g_Text = txtBiko.Text
 		frmMST.ShowDialog()
@@ -434,7 +436,7 @@ Partial Public Class frmENTRY001
 		End If
 	End Sub
 
-	Private Sub cmdB7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub cmdB7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdB7.Click
 		' This button uses list 8.
 		g_Mst = 8
 		g_Text = txtKEIKA.Text
@@ -466,7 +468,6 @@ Partial Public Class frmENTRY001
 			cmd.Parameters.AddWithValue("@SHUUSEI_H", CLng(dtNow.ToString("yyyyMMdd")))
 			cmd.Parameters.AddWithValue("@SHUUSEI_J", CLng(dtNow.ToString("HHmmss")))
 			cmd.ExecuteNonQuery()
-			Message.Show("000014", "医療機関:" & strName & " 医師:" & strIshi)
 			Return True
 		Catch ex As Exception
 			Message.Show("000004", Err.Description)

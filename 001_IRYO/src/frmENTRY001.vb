@@ -26,7 +26,7 @@ Partial Public Class frmENTRY001
     ''' フォームロードイベント
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmENTRY001_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ''読込総件数
         Dim TotalCnt As Integer
         ''SQL文字列
@@ -44,6 +44,8 @@ Partial Public Class frmENTRY001
             InputControl_SetUp()
 
             Program_ID = Me.ProgramID
+            ' 記入日の初期値（新規・複写）はサーバの日付
+            SysDateTime = DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect)
 
             Me.lblKANID.Text = frmMain.txtCode.Text
             Me.lblKANNAME.Text = frmMain.txtName.Text
@@ -172,7 +174,7 @@ Partial Public Class frmENTRY001
             Exit Sub
         End Try
     End Sub
-    Private Sub frmENTRY001_F6Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F6Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F6Process
         'フォーカスのあったコントロールを設定
         Dim ha As New DorvaVex.HyperCheckEventArgs(False, False)
         Dim col As New Collection
@@ -215,7 +217,7 @@ Partial Public Class frmENTRY001
     ''' F11ボタン（処理実行・保存・削除）
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmENTRY001_F11Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
         Dim PPrinterName As String
         Dim MsgPrintName As String
 
@@ -261,6 +263,8 @@ Partial Public Class frmENTRY001
                 End If
                 ' The confirmation shows whatever number txtBunsho holds after DataInsert.
                 Message.Show("000014", "文書番号:" & Me.txtBunsho.Text)
+                ' 保存した文書はこの後「修正」：もう一度保存しても新しい番号を取らない
+                If Me.Mode = OperationMode.NEW Or Me.Mode = OperationMode.COPY Then Me.Mode = OperationMode.EDIT
             End If
 
             Dim bufCalc As Integer
@@ -280,7 +284,7 @@ Partial Public Class frmENTRY001
     ''' F12ボタン（終了）
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmENTRY001_F12Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F12Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F12Process
         Try
             If Message.Confirm("000006", "終了") = DialogResult.No Then
                 Exit Sub
@@ -368,7 +372,7 @@ Partial Public Class frmENTRY001
 
                         ' The entry date is reset to the loaded system date whenever this phase is
                         ' entered.
-                        Me.txtKinyubi.Text = SysDateTime.ToString("yyyy/MM/dd")
+                        Me.txtKinyubi.Value = SysDateTime.Date
 
                     Case UIPhaseEnum.Key
 
@@ -392,7 +396,7 @@ Partial Public Class frmENTRY001
                         'Tabの状態
                         Me.Tab.SelectedTab = TabPage1
                         ' The entry date is reset here as well; a later load overwrites it.
-                        Me.txtKinyubi.Text = SysDateTime.ToString("yyyy/MM/dd")
+                        Me.txtKinyubi.Value = SysDateTime.Date
                         'ファンクションコンポーネントの使用可否
                         Me.F1Button.Enabled = False
                         Me.F2Button.Enabled = False
@@ -737,14 +741,15 @@ Partial Public Class frmENTRY001
             If Nz(rrs("KINYUBI"), 0) <> 0 Then
                 ' The format inserts slashes by digit position, so an eight-digit value is split
                 ' 4/2/2 into the yyyy/MM/dd shape used elsewhere on this form.
-                Me.txtKinyubi.Text = Format(CInt(Nz(rrs("KINYUBI"), 0)), "####/##/##")
+                ' 日付は Value に入れる（Mono の DateTimePicker.Text は表示の形式でしか読めない）
+                Me.txtKinyubi.Value = CDate(Format(CInt(Nz(rrs("KINYUBI"), 0)), "####/##/##"))
             Else
                 Me.txtKinyubi.Text = ""
             End If
 
             ' A copy takes today's date as its entry date instead of the source letter's date.
             If Me.Mode = OperationMode.COPY Then
-                Me.txtKinyubi.Text = SysDateTime.ToString("yyyy/MM/dd")
+                Me.txtKinyubi.Value = SysDateTime.Date
             End If
 
 

@@ -9,8 +9,6 @@ Public Class frmUpdateMessage
 
     Public Sub New()
         MyBase.New()
-        ' The printer list of frmPrintMessage starts from the printer chosen last.
-        cPrintResalt.PrintResalt_SelectPrinter = cUpdateResalt.UpdateResalt_SelectPrinter
         cUpdateResalt.UpdateResalt = ENUM_UPDATE_RESALT.RESALT_UpdateCancel
 
         Me.Text = "保存確認"
@@ -26,6 +24,12 @@ Public Class frmUpdateMessage
         Me.cmdPDF.Text = "保存+PDF"
         Me.cmdCancel.Location = New System.Drawing.Point(315, 35)
         Me.Controls.Add(Me.cmdUpdate)
+    End Sub
+
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        ' The printer list of frmPrintMessage starts from the printer the caller set before ShowDialog.
+        cPrintResalt.PrintResalt_SelectPrinter = cUpdateResalt.UpdateResalt_SelectPrinter
+        MyBase.OnLoad(e)
     End Sub
 
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click, cmdPrint.Click, cmdPDF.Click, cmdCancel.Click
