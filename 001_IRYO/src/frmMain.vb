@@ -925,6 +925,12 @@ ErrPro:
         da.Fill(ds, "TableBunsho")
         dgBunsho.DataSource = ds
         dgBunsho.DataMember = "TableBunsho"
+        ' Under Mono a new binding empties the table style's columns: the style is put back whole.
+        If DataGridTableStyle1.GridColumnStyles.Count = 0 Then
+            dgBunsho.TableStyles.Remove(DataGridTableStyle1)
+            DataGridTableStyle1.GridColumnStyles.AddRange(New DataGridColumnStyle() {BUNSHO_NO, KANJA_NO, 記入日, 書類名, 区分, SAKI_NAME, SAKI_ISHI})
+            dgBunsho.TableStyles.Add(DataGridTableStyle1)
+        End If
     End Sub
 
     ''' <summary>
