@@ -81,7 +81,8 @@ Public Class frmImp
 
             [OF].InitialDirectory = strIniValue '初期表示
 
-            [OF].Filter = "ＣＳＶファイル(*.CSV)|*.CSV" '拡張子選択
+            ' Mono のファイルダイアログは拡張子の大文字小文字を区別するため、小文字も並べる
+            [OF].Filter = "ＣＳＶファイル(*.CSV)|*.CSV;*.csv" '拡張子選択
 
             [OF].Title = "ファイルを選択してください" 'ダイアログボックスのタイトル
 
