@@ -288,7 +288,11 @@ Partial Public Class frmENTRY001
 
 				pdfEx.Export(TR_TEIKYO.Document, Corundum.WinTempFilePath & "\IRYO001.pdf")
 
-				System.Diagnostics.Process.Start(Corundum.WinTempFilePath & "\IRYO001.pdf")
+				' PDFを開くアプリケーションが無い環境では開かずに続ける（ファイルは一時フォルダに残る）
+				Try
+					System.Diagnostics.Process.Start((Corundum.WinTempFilePath & "\IRYO001.pdf").Replace("\"c, IO.Path.DirectorySeparatorChar))
+				Catch exOpen As System.ComponentModel.Win32Exception
+				End Try
 			End If
 
 			Return True

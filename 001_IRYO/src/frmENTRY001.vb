@@ -122,7 +122,7 @@ Partial Public Class frmENTRY001
     ''' F5ボタン（印刷）
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmENTRY001_F5Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmENTRY001_F5Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F5Process
         Dim PPrinterName As String
         Dim MsgPrintName As String
 

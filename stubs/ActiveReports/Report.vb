@@ -227,12 +227,16 @@ Namespace Global.GrapeCity.ActiveReports
                 End Sub
             Dim printPage As PrintPageEventHandler =
                 Sub(s, e)
-                    ' The page is drawn at 300 dpi and the image placed on the paper (in 1/100 inch).
+                    ' The page's texts and lines are drawn on the paper as they are, not as an image, so
+                    ' that the printer's output keeps the text. In points: on libgdiplus's printer surface
+                    ' texts and lines land in the same places only in this unit (in 1/100 inch or in
+                    ' pixels the texts are placed 100/72 or dpi/72 times too far).
                     Dim p = document.Pages(index)
-                    Using bmp = Global.GrapeCity.ActiveReports.Document.PageRenderer.Render(p, 300)
-                        e.Graphics.PageUnit = GraphicsUnit.Display
-                        e.Graphics.DrawImage(bmp, New RectangleF(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY, p.Width * 100, p.Height * 100))
-                    End Using
+                    Dim state = e.Graphics.Save()
+                    e.Graphics.PageUnit = GraphicsUnit.Point
+                    e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 0.72F, -e.PageSettings.HardMarginY * 0.72F)
+                    Global.GrapeCity.ActiveReports.Document.PageRenderer.Draw(e.Graphics, p, 72)
+                    e.Graphics.Restore(state)
                     index += 1
                     e.HasMorePages = index < document.Pages.Count
                 End Sub
