@@ -59,6 +59,35 @@ Public Class DataGrid
     End Sub
 
 
+    ''' <summary>
+    ''' Under Mono, entering a grid starts editing its current cell, which fails on a grid with no
+    ''' row: such a grid is entered without editing.
+    ''' </summary>
+    Protected Overrides Sub OnEnter(ByVal e As System.EventArgs)
+        If Me.DataSource Is Nothing OrElse Me.RowCount = 0 Then Exit Sub
+        MyBase.OnEnter(e)
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono the second click of a double-click on a cell lands in the cell's edit box, and
+    ''' the grid raises no DoubleClick: a click in the edit box right after one on the grid raises it.
+    ''' </summary>
+    Private LastMouseDown As Date
+
+    Protected Overrides Sub OnMouseDown(ByVal e As System.Windows.Forms.MouseEventArgs)
+        MyBase.OnMouseDown(e)
+        LastMouseDown = Now
+    End Sub
+
+    Protected Overrides Sub OnControlAdded(ByVal e As System.Windows.Forms.ControlEventArgs)
+        MyBase.OnControlAdded(e)
+        If TypeOf e.Control Is TextBoxBase Then AddHandler e.Control.MouseDown, AddressOf EditBox_MouseDown
+    End Sub
+
+    Private Sub EditBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If (Now - LastMouseDown).TotalMilliseconds <= SystemInformation.DoubleClickTime Then OnDoubleClick(System.EventArgs.Empty)
+    End Sub
+
     Private Sub DataGrid_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Reselects the current row on every repaint so it stays highlighted. -1 means no current
         ' row.
