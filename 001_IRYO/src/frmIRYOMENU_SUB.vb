@@ -27,6 +27,14 @@ Public Class frmIRYOMENU_SUB
         frmImp.ShowDialog()
     End Sub
 
+    '医療機関設定
+    Private Sub btnIRYO102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIRYO102.Click
+        Dim obj As New frmMASTER002
+
+        obj.ShowInTaskbar = False
+        obj.ShowDialog()
+    End Sub
+
     Private Sub btnIRYO103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIRYO103.Click
         Dim obj As New frmMASTER007
 

@@ -36,7 +36,7 @@ Partial Public Class frmMASTER004
 	''' <param name="sender"></param>
 	''' <param name="e"></param>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		' Input setup runs before the first phase assignment because the phase switch clears and
 		' disables the fields that the setup registers.
 		Try
@@ -86,6 +86,8 @@ Partial Public Class frmMASTER004
 						Me.F9Button.Enabled = False
 						Me.F10Button.Enabled = False
 						Me.F11Button.Enabled = False
+						'入力欄が使用不可になるので、キー入力をF1へ移す
+						Call Me.F1Button.Focus()
 
 					Case UIPhaseEnum.Key
 
@@ -242,7 +244,7 @@ Partial Public Class frmMASTER004
 				count = DorvaVex.DataBase.ExecuteScalar("COUNT(*)", "TU04_DOCTOR_TABLE", "TU04_DOCTOR_CODE = " & CLng(Me.txtISI_Code.Text), IXTADOR.ThisSystem.Connect)
 
 				If count <> 0 Then
-					DorvaVex.MessageBase.Control = sender : Call IXTADOR.Message.Show("000011")
+					DorvaVex.MessageBase.Control = sender : IXTADOR.Message.Code = "000011"
 					e.Cancel = True   'キャンセル
 					Exit Sub
 				End If
@@ -255,7 +257,8 @@ Partial Public Class frmMASTER004
 			If UIPhase = UIPhaseEnum.Key Or Mode = IXTADOR.OperationMode.削除 Then
 				If Mode <> IXTADOR.OperationMode.新規 Then
 					If Not DataSet(Me.txtISI_Code.Text) Then
-						DorvaVex.MessageBase.Control = sender : Call IXTADOR.Message.Show("000001")
+						DorvaVex.MessageBase.Control = sender : IXTADOR.Message.Code = "000001"
+						Call DorvaVex.CorundumWindows.EnabledControls(True, Me.pnlKey.Controls)   'コードを入れ直せるように
 						e.Cancel = True   'キャンセル
 						Exit Sub
 					End If
@@ -490,7 +493,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/31 ボタン名称統一・処理一部削除・Format前に処理
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F1Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F1Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F1Process
 		Mode = IXTADOR.OperationMode.新規
 		UIPhase = UIPhaseEnum.Key
 		Call txtISI_Code.Focus()
@@ -505,7 +508,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/31 ボタン名称統一・処理一部削除・Format前に処理
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F2Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F2Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F2Process
 		Mode = IXTADOR.OperationMode.訂正
 		UIPhase = UIPhaseEnum.Key
 	End Sub
@@ -519,7 +522,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/30 ボタン名称統一
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F3Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F3Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F3Process
 		Mode = IXTADOR.OperationMode.削除
 		UIPhase = UIPhaseEnum.Key
 	End Sub
@@ -533,7 +536,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/31 ボタン名称統一・処理一部削除・Format前に処理
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F10Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F10Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F10Process
 		Try
 
 			If IXTADOR.Message.Confirm("000006", "取消") = DialogResult.No Then Exit Sub
@@ -569,7 +572,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/30 ボタン名称統一
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F6Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F6Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F6Process
 		' F6検索処理
 		Dim ne As New DorvaVex.HyperCheckEventArgs(False, False)
 		' After a search is chosen, the same check that Enter triggers is run on the returned
@@ -579,6 +582,7 @@ Partial Public Class frmMASTER004
 		If IXTADOR.SeachRresult.SeachNotCancel Then
 			Me.txtISI_Code.Text = IXTADOR.SeachRresult.Code()
 			Call txtAiteiryo_Code_Check(sender, ne)
+			If ne.Cancel Then Call IXTADOR.Message.Show() : Call IXTADOR.Message.Focus()
 		End If
 	End Sub
 
@@ -591,7 +595,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/31 ボタン名称統一・処理一部削除・Format前に処理
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F11Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
 		Try
 
 			' Every registered field is validated before confirmation, so an empty name or kana
@@ -649,7 +653,7 @@ Partial Public Class frmMASTER004
 	''' 2005/03/30 ボタン名称統一
 	''' </history>
 	''' <remarks></remarks>
-	Private Sub frmMASTER004_F12Process(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub frmMASTER004_F12Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F12Process
 		Try
 			If IXTADOR.Message.Confirm("000006", "終了") = DialogResult.No Then
 				Exit Sub
@@ -680,7 +684,7 @@ Partial Public Class frmMASTER004
 	''' </history>
 	Private Sub Servants_GotError(ByVal sender As Object, ByVal e As DorvaVex.ShadowServantsGotErrorArgs) Handles Servants.GotError
 		' Validation errors are not shown in delete mode, where the body fields are disabled.
-		If Mode <> IXTADOR.OperationMode.削除 Then
+		If Mode <> IXTADOR.OperationMode.削除 Or UIPhase = UIPhaseEnum.Key Then
 			Call IXTADOR.Message.Show()
 			Call IXTADOR.Message.Focus()
 		End If

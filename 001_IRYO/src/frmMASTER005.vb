@@ -1,6 +1,5 @@
 Option Explicit On 
 Imports DorvaVex
-Imports MW.Common
 Imports System.Data.OleDb
 
 Partial Public Class frmMASTER005
@@ -14,7 +13,7 @@ Partial Public Class frmMASTER005
 
 #Region "startup"
 
-    Private Sub frmMASTER005_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'コントロールの書式設定
             InputControl_SetUp()
@@ -34,7 +33,7 @@ Partial Public Class frmMASTER005
         End Try
     End Sub
 
-    Private Sub frmMASTER005_F1Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F1Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F1Process
         ' Mode must be set before UIPhase, because the Key branch of the UIPhase setter reads Mode
         ' to enable F11 and, for Add, to propose the next code.
         Me.Mode = IXTADOR.OperationMode.Add
@@ -47,17 +46,17 @@ Partial Public Class frmMASTER005
         cmbKEI2.Text = CIni.Read("SYSTEM", "SAKI_KEI2", IXTADOR.ThisSystem.Ini.FileName, False)
     End Sub
 
-    Private Sub frmMASTER005_F2Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F2Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F2Process
         Me.Mode = IXTADOR.OperationMode.Modefy
         Me.UIPhase = UIPhaseEnum.Key
     End Sub
 
-    Private Sub frmMASTER005_F3Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F3Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F3Process
         Me.Mode = IXTADOR.OperationMode.Delete
         Me.UIPhase = UIPhaseEnum.Key
     End Sub
 
-    Private Sub frmMASTER005_F10Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F10Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F10Process
         Try
             If IXTADOR.Message.Confirm("000006", "取消") = Windows.Forms.DialogResult.No Then
                 Return
@@ -83,7 +82,7 @@ Partial Public Class frmMASTER005
         End Try
     End Sub
 
-    Private Sub frmMASTER005_F6Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F6Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F6Process
 
         Dim Parameter As DorvaVex.HyperCheckEventArgs = New DorvaVex.HyperCheckEventArgs(False, False)
 
@@ -97,11 +96,12 @@ Partial Public Class frmMASTER005
             ' The search result is put through the same code check as typing a code, so a picked
             ' entry moves on to the Body phase like a typed one.
             txtAiteishi_Code_Check(sender, Parameter)
+            If Parameter.Cancel Then IXTADOR.Message.Show() : IXTADOR.Message.Focus()
         End If
 
     End Sub
 
-    Private Sub frmMASTER005_F11Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
         Try
             ' Nothing is confirmed or written while any registered field fails its check. The
             ' pending message is shown and focused instead.
@@ -151,7 +151,7 @@ Partial Public Class frmMASTER005
         End Try
     End Sub
 
-    Private Sub frmMASTER005_F12Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER005_F12Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F12Process
         Try
             ' Answering No to the exit prompt leaves the form open in every phase.
             If IXTADOR.Message.Confirm("000006", "終了") = Windows.Forms.DialogResult.No Then
@@ -226,6 +226,8 @@ Partial Public Class frmMASTER005
                         F9Button.Enabled = False
                         F10Button.Enabled = False
                         F11Button.Enabled = False
+                        '入力欄が使用不可になるので、キー入力をF1へ移す
+                        F1Button.Focus()
 
                     Case UIPhaseEnum.Key
                         CorundumWindows.ClearControls(Me.pnlKey.Controls)

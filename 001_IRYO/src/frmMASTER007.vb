@@ -30,7 +30,7 @@ Partial Public Class frmMASTER007
     ''' The input servants are set up before the first phase is applied, because the phase setter
     ''' enables and clears the controls they watch.
     ''' </summary>
-    Private Sub frmMASTER007_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             '事業所入力制限設定
             InputControl_SetUp()
@@ -48,24 +48,24 @@ Partial Public Class frmMASTER007
             Call ThisSystem.ErrorCenter(ex)
         End Try
     End Sub
-    Private Sub frmMASTER007_F1Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F1Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F1Process
         Mode = OperationMode.INSERT
         UIPhase = UIPhaseEnum.Key
         txtCode.Focus()
 
     End Sub
 
-    Private Sub frmMASTER007_F2Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F2Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F2Process
         Mode = OperationMode.UPDATE
         UIPhase = UIPhaseEnum.Key
     End Sub
 
-    Private Sub frmMASTER007_F3Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F3Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F3Process
         Mode = OperationMode.DELETE
         UIPhase = UIPhaseEnum.Key
     End Sub
 
-    Private Sub frmMASTER007_F10Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F10Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F10Process
         Try
             If Message.Confirm("000006", "取消") = Windows.Forms.DialogResult.No Then
                 Exit Sub
@@ -93,7 +93,7 @@ Partial Public Class frmMASTER007
         End Try
     End Sub
 
-    Private Sub frmMASTER007_F6Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F6Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F6Process
         Dim args As New HyperCheckEventArgs(False, False)
 
         ' When the search is not cancelled, its code goes into txtCode and the same check runs as
@@ -103,11 +103,12 @@ Partial Public Class frmMASTER007
         If SeachRresult.SeachNotCancel Then
             txtCode.Text = SeachRresult.Code()
             txtAiteiryo_Code_Check(sender, args)
+            If args.Cancel Then Message.Show() : Message.Focus()
         End If
 
     End Sub
 
-    Private Sub frmMASTER007_F11Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
         Try
             Dim MessageNo As String
             ' Nothing is saved or deleted while any servant reports an invalid field.
@@ -153,7 +154,7 @@ Partial Public Class frmMASTER007
         End Try
     End Sub
 
-    Private Sub frmMASTER007_F12Process(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMASTER007_F12Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F12Process
         Try
             ' Any answer other than No closes the form.
             If Not Message.Confirm("000006", "終了") = Windows.Forms.DialogResult.No Then
@@ -169,13 +170,13 @@ Partial Public Class frmMASTER007
 
     Private Sub Servants_GotError(ByVal sender As Object, ByVal e As DorvaVex.ShadowServantsGotErrorArgs) Handles Servants.GotError
         ' No field message is shown in delete mode, where the body cannot be edited.
-        If Mode <> OperationMode.DELETE Then
+        If Mode <> OperationMode.DELETE Or UIPhase = UIPhaseEnum.Key Then
             Message.Show()
             Message.Focus()
         End If
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Enter Then
             Dim objControl As Control = Me.ActiveControl
             If Not objControl Is Nothing Then
@@ -195,7 +196,7 @@ Partial Public Class frmMASTER007
 
         End If
     End Sub
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' Marking Enter as handled stops the text box from processing the carriage return itself.
         If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
@@ -273,6 +274,8 @@ Partial Public Class frmMASTER007
                         Me.F9Button.Enabled = False
                         Me.F10Button.Enabled = False
                         Me.F11Button.Enabled = False
+                        '入力欄が使用不可になるので、キー入力をF1へ移す
+                        Me.F1Button.Focus()
 
                     Case UIPhaseEnum.Key
                         DorvaVex.CorundumWindows.ClearControls(pnlKey.Controls)
@@ -443,6 +446,7 @@ Partial Public Class frmMASTER007
                         ' which is txtCode or the F6 button.
                         DorvaVex.MessageBase.Control = CType(sender, Control)
                         Message.Code = "000001"
+                        DorvaVex.CorundumWindows.EnabledControls(True, pnlKey.Controls)   'コードを入れ直せるように
                         e.Cancel = True
                         Exit Sub
                     End If

@@ -95,8 +95,27 @@ Public Class FormBase
     End Sub
 
     Private Sub FormBase_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-
+        'ファンクションキーのボタンが表示・使用可のときだけ、そのボタンのイベントを発生させる
+        If IgnoreKey Then Exit Sub
+        Select Case e.KeyCode
+            Case Keys.F1 : If KeyEnabled(btn1) Then RaiseEvent F1Process(btn1, e)
+            Case Keys.F2 : If KeyEnabled(btn2) Then RaiseEvent F2Process(btn2, e)
+            Case Keys.F3 : If KeyEnabled(btn3) Then RaiseEvent F3Process(btn3, e)
+            Case Keys.F4 : If KeyEnabled(btn4) Then RaiseEvent F4Process(btn4, e)
+            Case Keys.F5 : If KeyEnabled(btn5) Then RaiseEvent F5Process(btn5, e)
+            Case Keys.F6 : If KeyEnabled(btn6) Then RaiseEvent F6Process(btn6, e)
+            Case Keys.F7 : If KeyEnabled(btn7) Then RaiseEvent F7Process(btn7, e)
+            Case Keys.F8 : If KeyEnabled(btn8) Then RaiseEvent F8Process(btn8, e)
+            Case Keys.F9 : If KeyEnabled(btn9) Then RaiseEvent F9Process(btn9, e)
+            Case Keys.F10 : If KeyEnabled(btn10) Then RaiseEvent F10Process(btn10, e)
+            Case Keys.F11 : If KeyEnabled(btn11) Then RaiseEvent F11Process(btn11, e)
+            Case Keys.F12 : If KeyEnabled(btn12) Then RaiseEvent F12Process(btn12, e)
+        End Select
     End Sub
+
+    Private Function KeyEnabled(ByVal btn As Windows.Forms.Button) As Boolean
+        Return btn.Visible AndAlso btn.Enabled
+    End Function
 
     Public Property IgnoreKey() As Boolean
         Get

@@ -60,6 +60,14 @@ Public Class FormBase2
     End Sub
 
     Private Sub FormBase2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
+        'ファンクションキーのボタンが表示・使用可のときだけ、そのボタンのイベントを発生させる
+        If IgnoreKey Then Exit Sub
+        Select Case e.KeyCode
+            Case Keys.F1 : If btn1.Visible AndAlso btn1.Enabled Then RaiseEvent F1Process(btn1, e)
+            Case Keys.F10 : If btn10.Visible AndAlso btn10.Enabled Then RaiseEvent F10Process(btn10, e)
+            Case Keys.F11 : If btn11.Visible AndAlso btn11.Enabled Then RaiseEvent F11Process(btn11, e)
+            Case Keys.F12 : If btn12.Visible AndAlso btn12.Enabled Then RaiseEvent F12Process(btn12, e)
+        End Select
     End Sub
 
     ''' <summary>
