@@ -93,7 +93,8 @@ Public Class ShadowServants
 
             ' Moves forward to the next tab stop among nested controls of the parent, wrapping
             ' around after the last one.
-            BeforeControl.Parent.SelectNextControl(BeforeControl, True, True, True, True)
+            ' チェック処理がフォーカスを移した場合（コード入力→ボディ等）は、そこからさらに進めない
+            If BeforeControl Is oServant.MasterControl Then BeforeControl.Parent.SelectNextControl(BeforeControl, True, True, True, True)
         End If
         Exit Function
 
