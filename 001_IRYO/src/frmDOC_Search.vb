@@ -77,8 +77,8 @@ Public Class frmDOC_Search
             CorundumWindows.ClearControls(Me.Controls)
 
             If ShowDisplay() = False Then
-                Me.Close()
-                Me.Dispose()
+                'Load の中で破棄すると ShowDialog が例外になり、Close も読込中は効かないので、DialogResult で閉じる
+                Me.DialogResult = DialogResult.Cancel
             End If
             Exit Sub
 

@@ -31,8 +31,8 @@ Public Class frmISHI_Search
             Call DorvaVex.CorundumWindows.ClearControls(Me.Controls)
 
             If ShowDisplay() = False Then
-                Me.Close()
-                Me.Dispose()
+                'Load の中で破棄すると ShowDialog が例外になり、Close も読込中は効かないので、DialogResult で閉じる
+                Me.DialogResult = DialogResult.Cancel
             End If
 
         Catch ex As Exception

@@ -76,8 +76,8 @@ Public Class frmKANJA_Search
             Me.rbtTowanai.Checked = True
             '//初期表示
             If Me.ShowDisplay() = False Then
-                Me.Close()
-                Me.Dispose()
+                'Load の中で破棄すると ShowDialog が例外になり、Close も読込中は効かないので、DialogResult で閉じる
+                Me.DialogResult = DialogResult.Cancel
                 Exit Sub
             End If
 

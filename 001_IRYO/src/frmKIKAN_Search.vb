@@ -57,8 +57,8 @@ Public Class frmKIKAN_Search
 
             ' With no match at load, the dialog closes without touching SeachRresult.
             If ShowDisplay() = False Then
-                Me.Close()
-                Me.Dispose()
+                'Load の中で破棄すると ShowDialog が例外になり、Close も読込中は効かないので、DialogResult で閉じる
+                Me.DialogResult = DialogResult.Cancel
                 Exit Sub
             End If
         Catch ex As Exception
