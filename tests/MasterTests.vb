@@ -253,6 +253,27 @@ Public Class MasterTests
     End Sub
 
     <Fact>
+    Public Sub MasterMenuOpensTheClinicMaster()
+        TestDb.Reset()
+        Dim menu As IRYO.frmIRYOMENU_SUB = Shown(Of IRYO.frmIRYOMENU_SUB)()
+        Dim seen As String = Nothing
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Dim dlg As IRYO.frmMASTER002 = Application.OpenForms.OfType(Of IRYO.frmMASTER002)().FirstOrDefault()
+                If dlg Is Nothing Then Exit Sub
+                t.Stop()
+                seen = Txt(dlg, "txtName").Text
+                dlg.Close()
+            End Sub
+        t.Start()
+        DirectCast(P(menu, "btnIRYO102"), Button).PerformClick()
+        t.Dispose()
+        Assert.Equal("さくら内科クリニック", seen)
+        menu.Close() : menu.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub KikanSearchOpensByItsNameAndHandsBackThePick()
         TestDb.Reset()
         TestDb.Scalar("INSERT INTO KIKAN_T VALUES (7, '中央病院', 'ﾁｭｳｵｳ'), (8, '北病院', 'ｷﾀ')")
