@@ -1072,7 +1072,7 @@ ErrPro:
     End Sub
 
     ''' <summary>
-    ''' F11 マスタメンテ：マスタメンテのメニューを開き、閉じたら医療機関と医師を読み直します。
+    ''' F11 マスタメンテ：マスタメンテのメニューを開きます。
     ''' </summary>
     Private Sub frmMain_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
         Dim frm As New frmIRYOMENU_SUB
