@@ -10,16 +10,6 @@ Public Class DbTests
         TestDb.Reset()
     End Sub
 
-    ''' <summary>
-    ''' Each test makes at most one database call through the libraries. They leave open every
-    ''' connection they read through (DataBase.ExecuteReader on a new ThisSystem.Connect(), its
-    ''' command never disposed), and under the OleDb stand-in any later Open on the same file runs
-    ''' Mono.Data.Sqlite's default PRAGMA journal_mode=Delete, which then fails ("database is
-    ''' locked" after 30 s; in ExecuteReader a message box that waits for ever).
-    ''' </summary>
-    Private Const Locked As String = "Blocked by the OleDb stand-in: a second connection opened during this call runs " &
-        "Mono.Data.Sqlite's default PRAGMA journal_mode=Delete and fails (database is locked) while the first stays open."
-
     Private Shared Function Open() As OleDbConnection
         Dim cn As OleDbConnection = CType(ThisSystem.Connect(), OleDbConnection)
         cn.Open()
@@ -132,7 +122,7 @@ Public Class DbTests
         Assert.Equal(expected, ThisSystem.GetFreeDateDayListSt(value))
     End Sub
 
-    <Fact(Skip:=Locked)>
+    <Fact>
     Public Sub SaibanInsertsCounterThenCountsUp()
         Dim m As New Master
         For n As Integer = 1 To 2
@@ -179,7 +169,7 @@ Public Class DbTests
         Assert.True(Login.NoData)
     End Sub
 
-    <Fact(Skip:=Locked)>
+    <Fact>
     Public Sub LoginFileLocksUntilDeleted()
         Assert.True(LoginFile.ChecktLogin("OP1"))
         Assert.False(LoginFile.ChecktLogin("OP1"))
@@ -187,7 +177,7 @@ Public Class DbTests
         Assert.True(LoginFile.ChecktLogin("OP1"))
     End Sub
 
-    <Fact(Skip:=Locked)>
+    <Fact>
     Public Sub HopeStartFindsTables()
         HOPE.HOPE_DoctorTableName = Nothing
         HOPE.Start()
@@ -199,7 +189,7 @@ Public Class DbTests
         TestDb.Scalar("INSERT INTO TK01_KANJYA VALUES ('K1', '山田 花子', 'ﾔﾏﾀﾞ ﾊﾅｺ', 2, 19800415, '100-0001', '東京都千代田区', '03-1111-2222', '')")
     End Sub
 
-    <Fact(Skip:=Locked)>
+    <Fact>
     Public Sub HopeDataSetLoadsPatientDoctorAndClinic()
         AddPatient()
         HOPE.DataSet("K1", "1")
