@@ -7,10 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class LetterTests
 
-    Private Shared Function Run(ByVal o As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Return o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(o, args)
-    End Function
-
     ''' <summary>The letter screen as the main screen opens it (g_Mode, g_BnNO) for patient 1001.</summary>
     Private Shared Function OpenLetter(ByVal mode As Integer, Optional ByVal no As String = "") As IRYO.frmENTRY001
         Dim main = IRYO.My.MyProject.Forms.frmMain
@@ -84,7 +80,7 @@ Public Class LetterTests
         Dim ini = IXTADOR.ThisSystem.Ini.FileName
         Dim kept = DorvaVex.CIni.Read("SYSTEM", "SAKI_KEI1", ini, False)
         Try
-            Using frm = OpenLetter(1), d As New SaveDialogs
+            Using frm = OpenLetter(1), d As Dialogs = SaveDialogs()
                 frm.cmbKEI1.Text = "御机下"
                 Run(frm, "frmENTRY001_F11Process", frm.F11Button, EventArgs.Empty)
                 Run(frm, "frmENTRY001_F11Process", frm.F11Button, EventArgs.Empty)
@@ -101,7 +97,7 @@ Public Class LetterTests
     <Fact>
     Public Sub SaveDialogCancelSavesNothing()
         TestDb.Reset()
-        Using frm = OpenLetter(1), d As New SaveDialogs(cancel:=True)
+        Using frm = OpenLetter(1), d As Dialogs = SaveDialogs(cancel:=True)
             Run(frm, "frmENTRY001_F11Process", frm.F11Button, EventArgs.Empty)
             Assert.Empty(d.Texts)
         End Using
@@ -183,40 +179,13 @@ Public Class LetterTests
         Assert.Equal(9L, TestDb.Scalar("SELECT BUNSHO_NO FROM TEIKYO_T"))
     End Sub
 
-    ''' <summary>
-    ''' Answers the save dialog (frmUpdateMessage) with 保存のみ or キャンセル and the message boxes with OK,
-    ''' keeping the messages' texts.
-    ''' </summary>
-    Private NotInheritable Class SaveDialogs
-        Implements IDisposable
-
-        Public ReadOnly Texts As New List(Of String)
-        Private ReadOnly Cancel As Boolean
-        Private WithEvents Tick As New Timer With {.Interval = 30}
-
-        Public Sub New(Optional ByVal cancel As Boolean = False)
-            Me.Cancel = cancel
-            Tick.Start()
-        End Sub
-
-        Private Sub Tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Tick.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal Then Continue For
-                If TypeOf f Is IRYO.frmUpdateMessage Then
-                    With CType(f, IRYO.frmUpdateMessage)
-                        If Cancel Then .cmdCancel.PerformClick() Else .cmdUpdate.PerformClick()
-                    End With
-                    Continue For
-                End If
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                If text IsNot Nothing Then Texts.Add(CStr(text.GetValue(f)))
-                f.DialogResult = DialogResult.OK
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Tick.Dispose()
-        End Sub
-    End Class
+    ''' <summary>Answers the save dialog (frmUpdateMessage) with 保存のみ, or キャンセル.</summary>
+    Private Shared Function SaveDialogs(Optional ByVal cancel As Boolean = False) As Dialogs
+        Return New Dialogs(Handle:=Function(f)
+                                       Dim frm = TryCast(f, IRYO.frmUpdateMessage)
+                                       If frm IsNot Nothing Then If cancel Then frm.cmdCancel.PerformClick() Else frm.cmdUpdate.PerformClick()
+                                       Return frm IsNot Nothing
+                                   End Function)
+    End Function
 
 End Class

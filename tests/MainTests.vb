@@ -6,10 +6,6 @@ Imports Xunit
 ''' </summary>
 Public Class MainTests
 
-    Private Shared Function Run(ByVal frm As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Return frm.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, args)
-    End Function
-
     ''' <summary>The main screen as the program opens it, its trial notice and licence screen answered.</summary>
     Private Shared Function OpenMain() As IRYO.frmMain
         TestDb.Reset()

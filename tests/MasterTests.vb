@@ -10,10 +10,6 @@ Public Class MasterTests
 
     Private Const Flags As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
 
-    Private Shared Function Run(ByVal o As Object, ByVal name As String, ParamArray args() As Object) As Object
-        Return o.GetType().GetMethod(name, Flags).Invoke(o, args)
-    End Function
-
     ''' <summary>A control (Friend WithEvents) or another member held in a property.</summary>
     Private Shared Function P(ByVal o As Object, ByVal name As String) As Object
         Return o.GetType().GetProperty(name, Flags).GetValue(o, Nothing)
@@ -257,18 +253,14 @@ Public Class MasterTests
         TestDb.Reset()
         Dim menu As IRYO.frmIRYOMENU_SUB = Shown(Of IRYO.frmIRYOMENU_SUB)()
         Dim seen As String = Nothing
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim dlg As IRYO.frmMASTER002 = Application.OpenForms.OfType(Of IRYO.frmMASTER002)().FirstOrDefault()
-                If dlg Is Nothing Then Exit Sub
-                t.Stop()
-                seen = Txt(dlg, "txtName").Text
-                dlg.Close()
-            End Sub
-        t.Start()
-        DirectCast(P(menu, "btnIRYO102"), Button).PerformClick()
-        t.Dispose()
+        Using New Dialogs(Handle:=Function(f)
+                                      If TypeOf f IsNot IRYO.frmMASTER002 Then Return False
+                                      seen = Txt(f, "txtName").Text
+                                      f.Close()
+                                      Return True
+                                  End Function)
+            DirectCast(P(menu, "btnIRYO102"), Button).PerformClick()
+        End Using
         Assert.Equal("さくら内科クリニック", seen)
         menu.Close() : menu.Dispose()
     End Sub
@@ -277,28 +269,19 @@ Public Class MasterTests
     Public Sub KikanSearchOpensByItsNameAndHandsBackThePick()
         TestDb.Reset()
         TestDb.Scalar("INSERT INTO KIKAN_T VALUES (7, '中央病院', 'ﾁｭｳｵｳ'), (8, '北病院', 'ｷﾀ')")
-        Dim ticks As Integer
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                ticks += 1
-                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmKIKAN_Search")
-                If dlg Is Nothing Then
-                    If ticks > 100 Then t.Stop()
-                    Exit Sub
-                End If
-                t.Stop()
-                Try
-                    Txt(dlg, "txtCode").Text = "8"
-                    Run(dlg, "ShowDisplay")
-                    Run(dlg, "cmdOK_Click", dlg, EventArgs.Empty)
-                Finally
-                    If Not dlg.IsDisposed Then dlg.Close()
-                End Try
-            End Sub
-        t.Start()
-        IXTADOR.SeachControl.Start("frmKIKAN_Search")
-        t.Dispose()
+        Using New Dialogs(Handle:=Function(dlg)
+                                      If dlg.Name <> "frmKIKAN_Search" Then Return False
+                                      Try
+                                          Txt(dlg, "txtCode").Text = "8"
+                                          Run(dlg, "ShowDisplay")
+                                          Run(dlg, "cmdOK_Click", dlg, EventArgs.Empty)
+                                      Finally
+                                          If Not dlg.IsDisposed Then dlg.Close()
+                                      End Try
+                                      Return True
+                                  End Function)
+            IXTADOR.SeachControl.Start("frmKIKAN_Search")
+        End Using
         Assert.True(IXTADOR.SeachRresult.SeachNotCancel)
         Assert.Equal("8", IXTADOR.SeachRresult.Code())
         Assert.Equal("北病院", IXTADOR.SeachRresult.Name)

@@ -38,6 +38,11 @@ Public Module TestDb
         IXTADOR.ThisSystem.start()
     End Sub
 
+    ''' <summary>Calls a form's own (private) method, as its events would.</summary>
+    Public Function Run(ByVal o As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(o, args)
+    End Function
+
     ''' <summary>Runs a query straight on the database file, apart from the program's code.</summary>
     Public Function Scalar(ByVal sql As String) As Object
         Using cn As New SqliteConnection("Data Source=" & IO.Path.Combine(Folder, "IRYO.mdb") & ";Version=3;")
