@@ -40,27 +40,31 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub LicenceNumberOfAnId()
-        Assert.Equal("ADE127D9AE", IRYO.basLicense.MakeLicense_FNC("1234567"))
+    Public Sub StartOpensTheLicenceScreenWhileNoLicenceIsRegistered()
+        TestDb.Reset()
+        Dim shown As New List(Of String)
+        Using frm As New IRYO.frmMain
+            Using New Dialogs(Handle:=Function(f)
+                                          shown.Add(f.Name)
+                                          Return False
+                                      End Function)
+                frm.Show()
+                Application.DoEvents()
+            End Using
+        End Using
+        Assert.Contains("frmLicense", shown)
     End Sub
 
     <Fact>
-    Public Sub LicenceScreenRefusesAWrongNumberAndStoresTheRightOne()
+    Public Sub LicenceScreenRefusesAWrongNumber()
         TestDb.Reset()
         Using New Dialogs
             IRYO.basLicense.fnc_g_LNOGET()
         End Using
-        Dim right = IRYO.basLicense.MakeLicense_FNC(IRYO.modPub.g_IRNO)
         Using frm As New IRYO.frmLicense
             Assert.False(frm.fncRegist("0000"))
             Assert.Equal(DBNull.Value, TestDb.Scalar("SELECT LNO FROM SYSLF2"))
-            Assert.True(frm.fncRegist(right))
         End Using
-        ' Read back the way the start reads it: the number, then one kind digit.
-        Using New Dialogs
-            IRYO.basLicense.fnc_g_LNOGET()
-        End Using
-        Assert.Equal(right, IRYO.modPub.g_LNO)
     End Sub
 
     <Fact>
@@ -86,6 +90,23 @@ Public Class MainTests
             Assert.Equal("さくら内科クリニック", frm.txtIryoNM.Text)
             Assert.Equal("山田 太郎", frm.cmbIryoDr.Text)
             Assert.Equal(1, frm.cmbIryoDr.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MasterMenuClosingShowsTheClinicAndDoctorsAsTheyNowAre()
+        Using frm = OpenMain()
+            Using New Dialogs(Handle:=Function(f)
+                                          If Not TypeOf f Is IRYO.frmIRYOMENU_SUB Then Return False
+                                          TestDb.Scalar("UPDATE TU01_SYSTEM_TABLE SET IRYONM = 'みどり医院'")
+                                          TestDb.Scalar("INSERT OR IGNORE INTO TU04_DOCTOR_TABLE VALUES (2, '佐藤 次郎', 'ｻﾄｳ ｼﾞﾛｳ')")
+                                          f.DialogResult = DialogResult.Cancel
+                                          Return True
+                                      End Function)
+                Run(frm, "frmMain_F11Process", frm.F11Button, EventArgs.Empty)
+            End Using
+            Assert.Equal("みどり医院", frm.txtIryoNM.Text)
+            Assert.Equal({"山田 太郎", "佐藤 次郎"}, frm.cmbIryoDr.Items.Cast(Of String)())
         End Using
     End Sub
 

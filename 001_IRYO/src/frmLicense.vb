@@ -27,6 +27,7 @@ Public Class frmLicense
     Public Sub New()
         MyBase.New()
         Me.Font = New Font("ＭＳ ゴシック", 11.25!)
+        Me.Name = "frmLicense"
         Me.Text = "ライセンス登録"
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
         Me.MaximizeBox = False

@@ -765,7 +765,13 @@ ErrPro:
         Dim MyFRM As New frmMASTER002
         MyFRM.ShowInTaskbar = False
         MyFRM.ShowDialog()
+        fncDispIryo()
+    End Sub
 
+    ''' <summary>
+    ''' 医療機関の行を読み直して画面に示します。
+    ''' </summary>
+    Private Sub fncDispIryo()
         Dim sql2 As String
 
         '事業名
@@ -788,7 +794,13 @@ ErrPro:
         Dim MyFRM As New frmMASTER004
         MyFRM.ShowInTaskbar = False
         MyFRM.ShowDialog()
+        fncDispDoctor()
+    End Sub
 
+    ''' <summary>
+    ''' 医師の一覧を読み直します。
+    ''' </summary>
+    Private Sub fncDispDoctor()
         '医師名
         Dim sql As String
 
@@ -1072,12 +1084,14 @@ ErrPro:
     End Sub
 
     ''' <summary>
-    ''' F11 マスタメンテ：マスタメンテのメニューを開きます。
+    ''' F11 マスタメンテ：マスタメンテのメニューを開き、閉じたあと医療機関と医師を読み直します。
     ''' </summary>
     Private Sub frmMain_F11Process(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.F11Process
         Dim frm As New frmIRYOMENU_SUB
         frm.ShowInTaskbar = False
         frm.ShowDialog()
+        fncDispIryo()
+        fncDispDoctor()
     End Sub
 
 #End Region
