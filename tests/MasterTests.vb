@@ -208,44 +208,71 @@ Public Class MasterTests
         frm.Close() : frm.Dispose()
     End Sub
 
-    ''' <summary>Rows the dialog's grid shows after its filter is applied.</summary>
-    Private Shared Function Filtered(ByVal frm As Form, ByVal grid As String, ByVal column As String) As String
-        Run(frm, "ShowDisplay")
-        Dim dt As DataTable = DirectCast(DirectCast(P(frm, grid), System.Windows.Forms.DataGrid).DataSource, DataTable)
-        Return String.Join(",", dt.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(column))))
+    ''' <summary>
+    ''' Opens a search dialog by its name as the program does; the user sets the filter, presses
+    ''' 実行, clicks the grid's second row and takes it with F11, Enter or a double-click. Gives the
+    ''' code that comes back through SeachRresult.
+    ''' </summary>
+    Private Shared Function Pick(ByVal dialog As String, ByVal grid As String, ByVal how As Keys, ByVal filter As Action(Of Form)) As String
+        Dim busy As Boolean
+        Using New Dialogs(Handle:=Function(dlg)
+                                      If dlg.Name <> dialog OrElse Not dlg.Visible Then Return False
+                                      If busy Then Return True
+                                      busy = True
+                                      Try
+                                          filter(dlg)
+                                          DirectCast(P(dlg, "btnFilter"), Button).PerformClick()
+                                          Application.DoEvents()
+                                          Dim g = DirectCast(P(dlg, grid), System.Windows.Forms.DataGrid)
+                                          g.CurrentRowIndex = 1
+                                          Select Case how
+                                              Case Keys.F11 : Raise(dlg, "OnKeyUp", New KeyEventArgs(Keys.F11))
+                                              Case Keys.Enter : Raise(g, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
+                                              Case Else : Raise(g, "OnDoubleClick", EventArgs.Empty)
+                                          End Select
+                                      Finally
+                                          If Not dlg.IsDisposed Then dlg.Close()
+                                      End Try
+                                      Return True
+                                  End Function)
+            IXTADOR.SeachControl.Start(dialog, "frmENTRY001", New Collection)
+        End Using
+        Return If(IXTADOR.SeachRresult.SeachNotCancel, IXTADOR.SeachRresult.Code(), Nothing)
     End Function
 
+    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Flags).Invoke(c, {e})
+    End Sub
+
     <Fact>
-    Public Sub SearchDialogsFilterTheirLists()
+    Public Sub SearchDialogsFilterThroughTheirButtonAndHandBackTheRowPicked()
         TestDb.Reset()
         TestDb.Scalar("INSERT INTO TU04_DOCTOR_TABLE VALUES (11, '田中', 'ﾀﾅｶ'), (12, '中田', 'ﾅｶﾀ'), (13, '山本', 'ﾔﾏﾓﾄ')")
         TestDb.Scalar("INSERT INTO ISHI_T (CODE, IRYONAME) VALUES (1, '中央病院'), (2, '北病院'), (3, '中央クリニック')")
-        TestDb.Scalar("INSERT INTO TK01_KANJYA (TK01_KANJYA_NO, TK01_NAME, TK01_KANA_NAME, TK01_SEIBETSU, TK01_BIRTH) VALUES ('1', 'A', 'ｻﾄｳ', 1, 19800101), ('2', 'B', 'ｻﾄﾐ', 2, 19900101), ('3', 'C', 'ｽｽﾞｷ', 2, 19700101), ('4*', 'D', 'ｻﾄｳ', 2, 19700101)")
+        TestDb.Scalar("INSERT INTO TK01_KANJYA (TK01_KANJYA_NO, TK01_NAME, TK01_KANA_NAME, TK01_SEIBETSU) VALUES ('1', 'A', 'ｻﾄｳ', 1), ('2', 'B', 'ｻﾄﾐ', 2), ('3', 'C', 'ｽｽﾞｷ', 2), ('4*', 'D', 'ｻﾄｳ', 2), ('5', 'E', 'ｻﾄﾔ', 2)")
         TestDb.Scalar("INSERT INTO KIKAN_T VALUES (7, '中央病院', 'ﾁｭｳｵｳ'), (8, '北病院', 'ｷﾀ')")
+        TestDb.Scalar("INSERT INTO TEIKYO_T (BUNSHO_NO, KANJYA_NO, SHUUSEI_H, SHUUSEI_J) VALUES (1, '5', 20240101, 90000), (2, '5', 20240301, 90000), (3, '2', 20240201, 90000)")
+        TestDb.Scalar("INSERT INTO SINDAN_T (BUNSHO_NO, KANJYA_NO, SHUUSEI_H, SHUUSEI_J) VALUES (4, '5', 20240101, 90000), (5, '5', 20240301, 90000), (6, '2', 20240201, 90000)")
 
-        Dim doc As IRYO.frmDOC_Search = Shown(Of IRYO.frmDOC_Search)()
-        Assert.Equal("1,11,12,13", Filtered(doc, "dgDoctor", "TU04_DOCTOR_CODE"))
-        Txt(doc, "txtName").Text = "ﾅｶ"
-        Assert.Equal("11,12", Filtered(doc, "dgDoctor", "TU04_DOCTOR_CODE"))
-        doc.Close() : doc.Dispose()
+        Assert.Equal("12", Pick("frmDOC_Search", "dgDoctor", Keys.F11, Sub(f) Txt(f, "txtName").Text = "ﾅｶ"))
+        Assert.Equal("1", Pick("frmISHI_Search", "dgIshi", Keys.Enter, Sub(f) Txt(f, "txtName").Text = "中央"))
+        Assert.Equal("5", Pick("frmKANJA_Search", "dgKanja", Keys.None, Sub(f)
+                                                                             Txt(f, "txtKANA").Text = "ｻﾄ"
+                                                                             DirectCast(P(f, "rbtWomen"), RadioButton).Checked = True
+                                                                         End Sub))
+        Assert.Equal("7", Pick("frmKIKAN_Search", "dgKikan", Keys.F11, Sub(f) Txt(f, "txtCode").Text = ""))
+        Assert.Equal("0000000001", Pick("frmBUNSHO_Search", "dgBunsho", Keys.Enter, Sub(f) Txt(f, "txtKANJA").Text = "5"))
+        Assert.Equal("0000000004", Pick("frmBUNSHO_Search2", "dgBunsho", Keys.None, Sub(f) Txt(f, "txtKANJA").Text = "5"))
 
-        Dim ishi As IRYO.frmISHI_Search = Shown(Of IRYO.frmISHI_Search)()
-        Txt(ishi, "txtName").Text = "中央"
-        Assert.Equal("3,1", Filtered(ishi, "dgIshi", "CODE"))
-        ishi.Close() : ishi.Dispose()
-
-        Dim kanja As IRYO.frmKANJA_Search = Shown(Of IRYO.frmKANJA_Search)()
-        Assert.Equal("1,2,3", Filtered(kanja, "dgKanja", "CODE"))
-        Txt(kanja, "txtKANA").Text = "ｻﾄ"
-        DirectCast(P(kanja, "rbtWomen"), RadioButton).Checked = True
-        Assert.Equal("2", Filtered(kanja, "dgKanja", "CODE"))
-        Assert.Equal("1990/01/01", CStr(DirectCast(DirectCast(P(kanja, "dgKanja"), System.Windows.Forms.DataGrid).DataSource, DataTable).Rows(0)("BIRTH")))
-        kanja.Close() : kanja.Dispose()
-
+        ' A filter that matches nothing says so and leaves nothing to pick.
         Dim kikan As IRYO.frmKIKAN_Search = Shown(Of IRYO.frmKIKAN_Search)()
-        Txt(kikan, "txtCode").Text = "8"
-        Assert.Equal("8", Filtered(kikan, "dgKikan", "KIKAN_CODE"))
-        kikan.Close() : kikan.Dispose()
+        kikan.txtCode.Text = "99"
+        Using d As New Dialogs
+            kikan.btnFilter.PerformClick()
+            Assert.Equal("該当するデータがありません。", d.Texts.Single())
+        End Using
+        Run(kikan, "cmdOK_Click", kikan, EventArgs.Empty)
+        Assert.False(IXTADOR.SeachRresult.SeachNotCancel)
     End Sub
 
     <Fact>

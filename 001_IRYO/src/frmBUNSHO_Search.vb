@@ -176,6 +176,8 @@ Public Class frmBUNSHO_Search
             oleAdapter = New OleDb.OleDbDataAdapter(oleCommand)
 
             '読込
+            ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+            dgBunsho.DataSource = Nothing
             oleAdapter.Fill(dtBunsho)
             ' The name has to match DataGridTableStyle1.MappingName so the grid applies that
             ' style's column order and widths. CodeColumnNo depends on this.

@@ -184,6 +184,8 @@ Public Class frmBUNSHO_Search2
             excCommand = New OleDbCommand(strSQL, excConnect)
             excAdapter = New OleDbDataAdapter(excCommand)
 
+            ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+            dgBunsho.DataSource = Nothing
             excAdapter.Fill(dtBunsho)
 
             ' The name must match the table style's MappingName. Otherwise the styled columns,

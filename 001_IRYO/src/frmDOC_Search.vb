@@ -224,6 +224,8 @@ Public Function ShowDisplay() As Boolean
             SetWhereParameters(cmCommand)
             daAdapter = New OleDbDataAdapter(cmCommand)
 
+            ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+            dgDoctor.DataSource = Nothing
             daAdapter.Fill(dtDoctor)
 
             ' This name must equal DataGridTableStyle1.MappingName. Otherwise the grid ignores the

@@ -111,6 +111,8 @@ Public Class frmISHI_Search
                 cm = New OleDb.OleDbCommand(stSQL, cn)
                 AddWhereParameter(cm)
                 da = New OleDb.OleDbDataAdapter(cm)
+                ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+                dgIshi.DataSource = Nothing
                 da.Fill(dtIshi)
                 ' This name must equal the MappingName of DataGridTableStyle1, or the column
                 ' widths and order are not applied.

@@ -205,6 +205,8 @@ Public Class frmKANJA_Search
             oAdapter = New OleDb.OleDbDataAdapter(oCmd)
 
             '//アダプタがデータ取得
+            ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+            dgKanja.DataSource = Nothing
             oAdapter.Fill(dtKanja)
             'データテーブル名
             dtKanja.TableName = "TableKanja"

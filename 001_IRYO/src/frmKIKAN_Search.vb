@@ -164,6 +164,8 @@ Public Class frmKIKAN_Search
             AddWhereParameter(cm)
             da = New OleDb.OleDbDataAdapter(cm)
             '取得
+            ' Unbound first: Mono's grid does not rebuild its rows from a table cleared and refilled while bound
+            dgKikan.DataSource = Nothing
             da.Fill(dtKikan)
 
             ' The designer's table style has MappingName TableKIKAN and sets the code and name
