@@ -4,11 +4,11 @@ Imports Xunit
 ''' <summary>Issue 7: a saved letter through rptENTRY001 (the ActiveReports stand-in) and frmENTRY001's PDF output.</summary>
 Public Class ReportTests
 
-    ''' <summary>A saved letter: patient 山田　花子 born 1983-05-31, from さくら内科クリニック, doctor 佐藤　一郎.</summary>
+    ''' <summary>A saved letter: patient 山田　花子 born 1983-05-31, from さくら内科クリニック to 中央病院's 鈴木　一郎, with its course (BYOJO).</summary>
     Private Shared Sub SaveLetter(ByVal no As Integer)
         TestDb.Reset()
-        TestDb.Scalar("INSERT INTO TEIKYO_T (BUNSHO_NO, KANJYA_NO, NAME, KANA, BIRTH, NENREI, SEIBETSU, ADDRESS, MOTO_NAME, MOTO_ISHI, TITLE1, BYOMEI, KINYUBI) " &
-                      "VALUES (" & no & ", '123', '山田　花子', 'ﾔﾏﾀﾞ ﾊﾅｺ', 19830531, 41, 2, '東京都港区', 'さくら内科クリニック', '佐藤　一郎', '紹介目的', '高血圧症', 20240401)")
+        TestDb.Scalar("INSERT INTO TEIKYO_T (BUNSHO_NO, KANJYA_NO, NAME, KANA, BIRTH, NENREI, SEIBETSU, ADDRESS, MOTO_NAME, MOTO_ISHI, TITLE1, SAKI_NAME, SAKI_ISHI, BYOMEI, BYOJO, KINYUBI) " &
+                      "VALUES (" & no & ", '123', '山田　花子', 'ﾔﾏﾀﾞ ﾊﾅｺ', 19830531, 41, 2, '東京都港区', 'さくら内科クリニック', '佐藤　一郎', '紹介目的', '中央病院', '鈴木　一郎', '高血圧症', '降圧薬で安定', 20240401)")
     End Sub
 
     Private Shared Function RunReport(ByVal no As String) As IRYO.rptENTRY001
@@ -28,7 +28,7 @@ Public Class ReportTests
         Assert.False(rpt.ReportNodata)
         Assert.Equal(1, rpt.Document.Pages.Count)
         Dim texts = String.Join("|", rpt.Document.Pages(0).Items.Where(Function(i) i.Visible).Select(Function(i) i.Text))
-        For Each s In {"山田　花子", "昭和58年  5月 31日生", "さくら内科クリニック", "佐藤　一郎"}
+        For Each s In {"中央病院", "鈴木　一郎", "降圧薬で安定"}
             Assert.Contains(s, texts)
         Next
     End Sub
@@ -57,7 +57,7 @@ Public Class ReportTests
             pr.WaitForExit()
         End Using
         ' pdftotext gives the full-width space (U+3000) as an ASCII space.
-        For Each s In {"山田 花子", "昭和58年 5月 31日生", "さくら内科クリニック", "佐藤 一郎"}
+        For Each s In {"中央病院", "鈴木 一郎", "降圧薬で安定"}
             Assert.Contains(s, pdfText)
         Next
     End Sub

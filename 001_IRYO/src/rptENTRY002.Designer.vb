@@ -1,4 +1,4 @@
-Partial Public Class rptENTRY001
+Partial Public Class rptENTRY002
     Inherits GrapeCity.ActiveReports.SectionReport
 
     'セクション レポートは、コンポーネント一覧をクリーンアップするために dispose をオーバーライドします。
@@ -13,7 +13,7 @@ Partial Public Class rptENTRY001
     'コード エディターを使って変更しないで下さい。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(rptENTRY001))
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(rptENTRY002))
         Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource
         Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter
         Me.GroupHeader1 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader

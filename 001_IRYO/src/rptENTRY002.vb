@@ -4,7 +4,7 @@ Imports GrapeCity.ActiveReports.Document.Section
 Imports DorvaVex.Corundum
 Imports IXTADOR
 
-Partial Public Class rptENTRY001
+Public Class rptENTRY002
 
     ''' <summary>
     ''' Only the NoData handler sets this, so it turns True when the source yields no records.
