@@ -227,7 +227,7 @@ Public Class MasterTests
                                           g.CurrentRowIndex = 1
                                           Select Case how
                                               Case Keys.F11 : Raise(dlg, "OnKeyUp", New KeyEventArgs(Keys.F11))
-                                              Case Keys.Enter : Raise(g, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
+                                              Case Keys.Enter : g.PreProcessMessage(System.Windows.Forms.Message.Create(g.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
                                               Case Else : Raise(g, "OnDoubleClick", EventArgs.Empty)
                                           End Select
                                       Finally

@@ -88,6 +88,16 @@ Public Class DataGrid
         If (Now - LastMouseDown).TotalMilliseconds <= SystemInformation.DoubleClickTime Then OnDoubleClick(System.EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' Under Mono the cell's edit box takes Enter, and the grid raises no KeyPress for it: Enter
+    ''' raises the grid's KeyPress of a carriage return here. A grid that its handler disposed (a
+    ''' dialog that closed on the pick) takes the key no further.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.Enter Then OnKeyPress(New KeyPressEventArgs(ControlChars.Cr))
+        Return IsDisposed OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub DataGrid_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Reselects the current row on every repaint so it stays highlighted. -1 means no current
         ' row.
