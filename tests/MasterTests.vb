@@ -144,17 +144,18 @@ Public Class MasterTests
         Assert.Same(Txt(frm, "txtIryoName"), frm.ActiveControl)
         Assert.False(Valid(frm))                           ' 医療機関名 is required
         Txt(frm, "txtIryoName").Text = "中央病院"
-        Txt(frm, "cmbSAKI_KA").Text = "内科"
+        Txt(frm, "cmbSAKI_KA").Text = "循環器内科"          ' typed, not one of the list's items
         Assert.True(Valid(frm))
         Assert.True(CBool(Run(frm, "DataInsert")))
         Assert.Equal("先生", TestDb.Scalar("SELECT KEI1 FROM ISHI_T WHERE CODE = 1"))
         Key(frm, 1)
+        Assert.Equal("", Txt(frm, "cmbSAKI_KA").Text)     ' the screen's clear empties the typed 科名
         Assert.True(Check(frm, "txtAiteishi_Code_Check", "1", "txtCode"))
         Assert.Equal("000011", IXTADOR.Message.Code)
 
         Key(frm, 2)
         Assert.False(Check(frm, "txtAiteishi_Code_Check", "1", "txtCode"))
-        Assert.Equal("内科", Txt(frm, "cmbSAKI_KA").Text)
+        Assert.Equal("循環器内科", Txt(frm, "cmbSAKI_KA").Text)
         Txt(frm, "txtIshi").Text = "伊藤"
         Assert.True(CBool(Run(frm, "DataInsert")))
         Assert.Equal("伊藤", TestDb.Scalar("SELECT ISHI FROM ISHI_T WHERE CODE = 1"))

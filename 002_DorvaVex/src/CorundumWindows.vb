@@ -78,6 +78,8 @@ Public Class CorundumWindows
             ElseIf TypeOf (C) Is ComboBox Then
 
                 'コンボボックスイニシャル
+                ' The text is emptied too, because Mono keeps a typed text that matches no item.
+                C.Text = ""
                 CType(C, ComboBox).SelectedIndex = -1
 
             ElseIf TypeOf (C) Is CheckBox Then
@@ -136,7 +138,9 @@ Public Class CorundumWindows
     '引数：Comboboxコントロール
     '***********************************************************************
     Public Shared Function ClearComboBox(ByVal Ctrl As ComboBox)
-        ' Deselects without removing items.
+        ' Deselects without removing items. The text is emptied first, because Mono keeps a typed
+        ' text that matches no item.
+        Ctrl.Text = ""
         Ctrl.SelectedIndex = -1
     End Function
 
