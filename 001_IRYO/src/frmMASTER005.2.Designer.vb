@@ -3211,7 +3211,6 @@ Partial Class frmMASTER005
         Me.cmbSAKI_KA.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmbSAKI_KA.FormattingEnabled = True
         Me.cmbSAKI_KA.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.cmbSAKI_KA.ItemHeight = 13
         Me.cmbSAKI_KA.Items.AddRange(New Object() {"", "内科", "外科", "整形外科", "形成外科", "脳神経外科", "小児科", "産婦人科", "皮膚科", "泌尿器科", "眼科", "耳鼻咽喉科", "リハビリ科", "放射線科", "精神科", "麻酔科", "神経内科", "心臓血管外科"})
         Me.cmbSAKI_KA.Location = New System.Drawing.Point(170, 32)
         Me.cmbSAKI_KA.Name = "cmbSAKI_KA"
