@@ -33,6 +33,7 @@ Public Class frmIRYOMENU_SUB
 
         obj.ShowInTaskbar = False
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub btnIRYO103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIRYO103.Click
@@ -40,6 +41,7 @@ Public Class frmIRYOMENU_SUB
 
         obj.ShowInTaskbar = False
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     Private Sub btnIRYO104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIRYO104.Click
@@ -47,6 +49,7 @@ Public Class frmIRYOMENU_SUB
 
         obj.ShowInTaskbar = False
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 
     ''' <summary>
@@ -57,5 +60,6 @@ Public Class frmIRYOMENU_SUB
 
         obj.ShowInTaskbar = False
         obj.ShowDialog()
+        obj.Dispose()
     End Sub
 End Class
