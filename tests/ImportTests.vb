@@ -32,4 +32,12 @@ Public Class ImportTests
         Assert.Equal("新名|2|19000101|京都府", TestDb.Scalar("SELECT TK01_NAME || '|' || TK01_SEIBETSU || '|' || TK01_BIRTH || '|' || TK01_ADDRESS FROM TK01_KANJYA WHERE TK01_KANJYA_NO = '200'"))
     End Sub
 
+    <Fact>
+    Public Sub SamePatientTwiceInOneFileKeepsTheLaterRow()
+        TestDb.Reset()
+        Assert.True(Import("300,先名,ｾﾝﾒｲ,1,19600101,1000004,奈良県,0742-00-0000",
+                           "300,後名,ｺｳﾒｲ,2,19600101,1000004,奈良県,0742-00-0000"))
+        Assert.Equal("後名|2", TestDb.Scalar("SELECT group_concat(TK01_NAME || '|' || TK01_SEIBETSU) FROM TK01_KANJYA"))
+    End Sub
+
 End Class

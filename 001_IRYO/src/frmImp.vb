@@ -168,9 +168,10 @@ Public Class frmImp
                     ' Single quotes are doubled because the number is built into the SQL text.
                     strCommand = strCommand & " TK01_KANJYA_NO = '" & Replace(strKanjyaNO, "'", "''") & "'"
 
-                    ' The existence check runs on conChk, outside trn, so it sees only rows
-                    ' committed before this import, not rows written earlier in the same file.
-                    drChk = DataBase.ExecuteReader(strCommand, conChk)
+                    ' The existence check runs inside trn, so it also sees rows written earlier
+                    ' in the same file.
+                    cmdIns.CommandText = strCommand
+                    drChk = cmdIns.ExecuteReader()
 
                     If drChk.Read Then
                         bllUpdate = True '既に患者登録されている為、UPDATE処理へ
