@@ -277,6 +277,22 @@ Public Class MasterTests
     End Sub
 
     <Fact>
+    Public Sub PatientSearchFindsANumberTypedWithSpaces()
+        TestDb.Reset()
+        TestDb.Scalar("INSERT INTO TK01_KANJYA (TK01_KANJYA_NO, TK01_NAME, TK01_KANA_NAME, TK01_SEIBETSU) VALUES ('3', 'C', 'ｽｽﾞｷ', 2), ('5', 'E', 'ｻﾄﾔ', 2)")
+        Dim kanja As IRYO.frmKANJA_Search = Shown(Of IRYO.frmKANJA_Search)()
+        kanja.txtCode.Text = " 5 "
+        Using d As New Dialogs
+            kanja.btnFilter.PerformClick()
+            Assert.Empty(d.Texts)
+        End Using
+        Dim rows As DataRowCollection = DirectCast(kanja.dgKanja.DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("5", rows(0)("CODE"))
+        kanja.Close() : kanja.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub MasterMenuOpensTheClinicMaster()
         TestDb.Reset()
         Dim menu As IRYO.frmIRYOMENU_SUB = Shown(Of IRYO.frmIRYOMENU_SUB)()

@@ -275,7 +275,7 @@ Public Class frmKANJA_Search
         If Len(Trim(Me.txtCode.Text)) <> 0 Then
             '数値の場合、厳密検索
             If IsNumeric(Trim(Me.txtCode.Text)) = True Then
-                sCd = Me.txtCode.Text
+                sCd = Trim(Me.txtCode.Text)
                 sWhere = "TK01_KANJYA_NO = '" & sCd & "'"
             End If
         End If
