@@ -466,14 +466,14 @@ Partial Public Class frmMASTER004
 
 			Return True
 		Catch ex As Exception
-			If Connect.State = ConnectionState.Open Then
-				Call Connect.Close()
-				Call Connect.Dispose()
-			End If
-
 			If trn IsNot Nothing Then
 				Call trn.Rollback()
 				Call trn.Dispose()
+			End If
+
+			If Connect.State = ConnectionState.Open Then
+				Call Connect.Close()
+				Call Connect.Dispose()
 			End If
 			Exit Function
 		End Try
