@@ -614,16 +614,16 @@ Partial Public Class frmMASTER005
             Return True
 
         Catch ex As System.Exception
-            ' The connection is closed here only if it was opened, before the transaction is
+            ' The connection is closed here only if it was opened, after the transaction is
             ' rolled back.
-            If oConnect.State = ConnectionState.Open Then
-                oConnect.Close()
-                oConnect.Dispose()
-            End If
-
             If Not tran Is Nothing Then
                 tran.Rollback()
                 tran.Dispose()
+            End If
+
+            If oConnect.State = ConnectionState.Open Then
+                oConnect.Close()
+                oConnect.Dispose()
             End If
         End Try
     End Function
