@@ -3,6 +3,7 @@ Partial Class frmPkbn
     Inherits System.Windows.Forms.Form
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
     End Sub
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
