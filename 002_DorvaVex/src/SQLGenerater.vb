@@ -1,8 +1,8 @@
 Public Class SQLGenerater
 
-    Private Shared _KEYS As New SQLGeneratorKeyCollection
-    Private Shared _KEYS2 As New SQLGeneratorKeyCollection
-    Private Shared _KEYS3 As New SQLGeneratorKeyCollection
+    Private _KEYS As New SQLGeneratorKeyCollection
+    Private _KEYS2 As New SQLGeneratorKeyCollection
+    Private _KEYS3 As New SQLGeneratorKeyCollection
 
     Public AllowKeyUpdate As Boolean
 
@@ -40,6 +40,7 @@ Public Class SQLGenerater
         Set(ByVal value As Object)
             _KEYS.Add(ItemName)
             _KEYS2.Add(value)
+            _KEYS3.Add(VarType(value))
         End Set
     End Property
 
@@ -67,10 +68,10 @@ Public Class SQLGenerater
         End Get
 
         Set(ByVal value As String)
-            If (ValueType = VariantType.Long Or ValueType = VariantType.Long) And (value & "") = "" Then
+            If (ValueType = VariantType.Long Or ValueType = VariantType.Integer Or ValueType = VariantType.Short Or ValueType = VariantType.Byte Or ValueType = VariantType.Single Or ValueType = VariantType.Double Or ValueType = VariantType.Decimal Or ValueType = VariantType.Currency) And (value & "") = "" Then
             Else
                 Item(ItemName) = value
-                _KEYS3.Add(ValueType)
+                _KEYS3(_KEYS3.Count - 1) = ValueType
             End If
         End Set
     End Property
