@@ -20,7 +20,7 @@ Public Class Login
 
 
                 LoginInfo.OperatorCD = OpratorCD
-                LoginInfo.OperatorName = AdminOpratorPwd
+                LoginInfo.OperatorName = OpratorCD
 
                 LoginInfo.OperatorKengen = 9
                 LoginInfo.OperatorPassword = AdminOpratorPwd
@@ -108,7 +108,7 @@ Public Class LoginFile
 
         cn = ThisSystem.Connect
         cn.Open()
-        tx = cn.BeginTransaction()
+        tx = cn.BeginTransaction(IsolationLevel.Serializable)
 
         Ret = CheckLogin(OP_CODE, tx)
         ' This commits whatever CheckLogin wrote. A row inserted here stays until DelLogin removes
@@ -133,9 +133,10 @@ Public Class LoginFile
         End If
 
         Dim dr As System.Data.OleDb.OleDbDataReader
-        ' The existence check runs on its own connection, outside the caller's transaction. Only
-        ' the insert below joins that transaction.
-        dr = DorvaVex.DataBase.ExecuteReader(Sql, ThisSystem.Connect)
+        ' The existence check runs inside the caller's transaction, on the same connection as the
+        ' insert below.
+        CMD = New OleDbCommand(Sql, Transaction.Connection, Transaction)
+        dr = CMD.ExecuteReader()
         ' An existing LOGIN_T row means the operator is already signed in. False is returned and
         ' nothing is written.
         If (dr.Read() = True) Then
@@ -149,8 +150,9 @@ Public Class LoginFile
         SQLG("OP_CODE", VariantType.String) = OP_CODE
         ' The date and time are stored as the numbers yyyyMMdd and HHmmss taken from the database
         ' server clock, not the local clock.
-        SQLG("JIKKO_H", VariantType.Long) = Format(DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect), "yyyyMMdd") '実行年月日
-        SQLG("JIKKO_J", VariantType.Long) = Format(DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect), "HHmmss") '実行時間
+        Dim SvDate As Object = DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect)
+        SQLG("JIKKO_H", VariantType.Long) = Format(SvDate, "yyyyMMdd") '実行年月日
+        SQLG("JIKKO_J", VariantType.Long) = Format(SvDate, "HHmmss") '実行時間
         tmp = SQLG.GetInsertCommand '挿入する場合
 
         CMD = New OleDbCommand

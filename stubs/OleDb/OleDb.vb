@@ -90,6 +90,11 @@ Namespace Global.System.Data.OleDb
             Return New OleDbTransaction(Me, Inner.BeginTransaction())
         End Function
 
+        ''' <summary>Serializable takes the write lock at once (BEGIN IMMEDIATE), so a second such transaction waits for the first.</summary>
+        Public Shadows Function BeginTransaction(ByVal isolationLevel As IsolationLevel) As OleDbTransaction
+            Return New OleDbTransaction(Me, Inner.BeginTransaction(isolationLevel))
+        End Function
+
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As DbTransaction
             Return BeginTransaction()
         End Function
