@@ -22,15 +22,17 @@ Public Class Master : Inherits MasterBase
         ' PROGRAM_ID.
         Sql = "SELECT BUNSHO_NO FROM BUNSHO_T WHERE KANJYA_NO='9999999999' AND PROGRAM_ID = '" & Replace(PG_ID, "'", "''") & "'"
 
-        CMD = New OleDbCommand(Sql, ThisSystem.Connect)
-        CMD.Connection.Open()
+        ' This update changes nothing but takes the counter's write lock inside the transaction, so a
+        ' second caller waits for this one and then reads the new number.
+        CMD = New OleDbCommand("UPDATE BUNSHO_T SET BUNSHO_NO = BUNSHO_NO WHERE KANJYA_NO='9999999999' AND PROGRAM_ID = '" & Replace(PG_ID, "'", "''") & "'", Transaction.Connection, Transaction)
+        CMD.ExecuteNonQuery()
+        CMD.CommandText = Sql
         '現在の番号取得
         maxno = CMD.ExecuteScalar()
 
         ' For example, a stored 41 returns 42, and 42 is written back.
         Dim def_no As Integer = maxno + 1
 
-        CMD.Connection.Close()
 
         Dim SQLG As New DorvaVex.SQLGenerater("BUNSHO_T")
         SQLG("KANJYA_NO", VariantType.String) = SaibanKanja
