@@ -24,10 +24,16 @@ Public Class HOPE
 
 
         '患者情報の読み込み
-        HOPE_KANJA_Set(KANJA_No)
+        If Not HOPE_KANJA_Set(KANJA_No) Then
+            HOPE_KANJA.CODE = Nothing : HOPE_KANJA.KANA = Nothing : HOPE_KANJA.NAME = Nothing
+            HOPE_KANJA.SEIBETSU = Nothing : HOPE_KANJA.BIRTH = Nothing : HOPE_KANJA.TEL = Nothing
+            HOPE_KANJA.POST_NO = Nothing : HOPE_KANJA.ADDRESS = Nothing
+        End If
 
         '医師情報の読み込み
-        HOPE_DOCTOR_Set(DOCTOR_No)
+        If Not HOPE_DOCTOR_Set(DOCTOR_No) Then
+            HOPE_Doctor.DOCTOR_CODE = Nothing : HOPE_Doctor.DOCTOR_NAME = Nothing : HOPE_Doctor.SEISHIKI_DOCTOR_NAME = Nothing
+        End If
 
         '個人医療機関情報の読み込み
         HOPE_HOSPITAL_Set()
