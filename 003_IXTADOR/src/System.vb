@@ -262,8 +262,6 @@ Public Class ThisSystem
                 End If
             End If
 
-            file = New System.IO.StreamWriter(strFileName, True)
-
             ' Line format: timestamp, user name, description, then six caller frames as
             ' Type.Method. If fewer than six frames sit above this method, building the line fails
             ' and nothing is written.
@@ -288,6 +286,7 @@ Public Class ThisSystem
             ' Line breaks inside the entry become <BR> so each entry stays on one log line.
             sData = sData.Replace(vbCrLf, "<BR>")
             sData = sData & vbCrLf
+            file = New System.IO.StreamWriter(strFileName, True)
             file.Write(sData)
             file.Close()
         Catch ex As Exception
@@ -533,7 +532,8 @@ Public Class ThisSystem
                 strSQL = strSQL & " WHERE SEIREKI <= " & Replace(strSeireki, "/", "")
                 strSQL = strSQL & " ORDER BY SEIREKI DESC"
 
-                adoRcs = CType(DataBase.ExecuteReader(strSQL, Connect), OleDbDataReader)
+                Dim con As System.Data.IDbConnection = Connect()
+                adoRcs = CType(DataBase.ExecuteReader(strSQL, con), OleDbDataReader)
                 If adoRcs.Read = False Then
                     adoRcs.Close()
                 Else
@@ -541,9 +541,12 @@ Public Class ThisSystem
                     strYMD_NEXT = adoRcs.Item("SEIREKI")
 
                     strYY = Math.Abs(CType(Mid(strYMD_NEXT, 1, 4), Integer) - CType(1, Integer) - CType(Mid(strSeireki, 1, 4), Integer))
+                    adoRcs.Close()
                 End If
+                con.Close()
         End Select
 
+        Return strSeireki
     End Function
 #End Region
 
