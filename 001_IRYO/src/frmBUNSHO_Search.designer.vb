@@ -344,6 +344,7 @@ Partial Class frmBUNSHO_Search
         Me.ClientSize = New System.Drawing.Size(758, 512)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.cmdFilSet)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
