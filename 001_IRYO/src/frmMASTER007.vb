@@ -727,13 +727,13 @@ ErrorHandler:
 
             DataDelete = True
         Catch ex As Exception
-            If sClass.State = ConnectionState.Open Then
-                sClass.Close()
-                sClass.Dispose()
-            End If
             If Not trans Is Nothing Then
                 trans.Rollback()
                 trans.Dispose()
+            End If
+            If sClass.State = ConnectionState.Open Then
+                sClass.Close()
+                sClass.Dispose()
             End If
         End Try
 

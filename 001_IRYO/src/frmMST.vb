@@ -341,13 +341,13 @@ End Sub
 
         Catch ex As Exception
             ' On failure the error is swallowed and the function returns False.
-            If con.State = ConnectionState.Open Then
-                con.Close()
-                con.Dispose()
-            End If
             If Not tran Is Nothing Then
                 Call tran.Rollback()
                 Call tran.Dispose()
+            End If
+            If con.State = ConnectionState.Open Then
+                con.Close()
+                con.Dispose()
             End If
             Exit Try
         End Try
