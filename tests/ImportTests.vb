@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-''' <summary>Issue 9: patients from a Shift_JIS CSV file through frmImp's own import code.</summary>
+''' <summary>Patients from a Shift_JIS CSV file through frmImp's own import code.</summary>
 Public Class ImportTests
 
     Private Shared Function Import(ByVal ParamArray lines() As String) As Boolean

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-''' <summary>Issue 7: a saved letter through rptENTRY001 (the ActiveReports stand-in) and frmENTRY001's PDF output.</summary>
+''' <summary>A saved letter through rptENTRY001 (the ActiveReports stand-in) and frmENTRY001's PDF output.</summary>
 Public Class ReportTests
 
     ''' <summary>A saved letter: patient 山田　花子 born 1983-05-31, from さくら内科クリニック to 中央病院's 鈴木　一郎, with its course (BYOJO).</summary>
