@@ -150,7 +150,7 @@ Public Class LoginFile
         SQLG("OP_CODE", VariantType.String) = OP_CODE
         ' The date and time are stored as the numbers yyyyMMdd and HHmmss taken from the database
         ' server clock, not the local clock.
-        Dim SvDate As Object = DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect)
+        Dim SvDate As Date = DorvaVex.DataBase.GetServerDateTime(ThisSystem.Connect)
         SQLG("JIKKO_H", VariantType.Long) = Format(SvDate, "yyyyMMdd") '実行年月日
         SQLG("JIKKO_J", VariantType.Long) = Format(SvDate, "HHmmss") '実行時間
         tmp = SQLG.GetInsertCommand '挿入する場合
