@@ -128,7 +128,7 @@ Public Class LoginFile
         Dim tmp As String
 
         '管理者には無効
-        If OP_CODE = "123456789" Then
+        If OP_CODE = Login.AdminOpratorCD Then
             Return True
         End If
 
