@@ -6,7 +6,7 @@ Public Class frmPkbn
     Public p_KBN As Integer
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        cPrintResalt.PrintResalt = CType(13, ENUM_PRINT_RESALT)
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_Cancel, ENUM_PRINT_RESALT)
         cPrintResalt.PrintResalt_SelectPrinter = ""
         Me.Close()
         Me.Dispose()
@@ -41,25 +41,25 @@ Public Class frmPkbn
     ''' form.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        cPrintResalt.PrintResalt = ENUM_PRINT_RESALT.RESALT_PDF
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_SYURUI1, ENUM_PRINT_RESALT)
         Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        cPrintResalt.PrintResalt = ENUM_PRINT_RESALT.RESALT_Cancel
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_SYURUI2, ENUM_PRINT_RESALT)
         Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        cPrintResalt.PrintResalt = CType(3, ENUM_PRINT_RESALT)
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_SYURUI3, ENUM_PRINT_RESALT)
         Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        cPrintResalt.PrintResalt = CType(4, ENUM_PRINT_RESALT)
+        cPrintResalt.PrintResalt = CType(ENUM_PKBN_RESALT.RESALT_SYURUI4, ENUM_PRINT_RESALT)
         Me.Close()
         Me.Dispose()
     End Sub
