@@ -43,10 +43,10 @@ Partial Public Class frmENTRY001
 			Dc.Transaction = Tran
 
 			Dim KEY_Id As Long			'   採番の為のキー変数
-			' Only modes 1 and 4 draw a new BUNSHO_NO, inside the same transaction as the insert,
+			' Only the new and copy modes draw a new BUNSHO_NO, inside the same transaction as the insert,
 			' so a rollback here also covers the numbering call. Every other mode reuses the
 			' number shown in txtBunsho and updates that row.
-			If Me.Mode = 1 Or Me.Mode = 4 Then KEY_Id = Ms.GetSaiban("TEIKYO", Tran)
+			If Me.Mode = OperationMode.NEW Or Me.Mode = OperationMode.COPY Then KEY_Id = Ms.GetSaiban("TEIKYO", Tran)
 
 			Dim Sg As New SQLGenerater("TEIKYO_T")
 			Dim Sql As String
@@ -57,7 +57,7 @@ Partial Public Class frmENTRY001
 			' new row gets identical pairs. HHmmss is stored as a Long, so "090509" is saved as
 			' 90509.
 			Dim NOW_DATE As Date = DataBase.GetServerDateTime(IXTADOR.ThisSystem.Connect)
-			If Mode = 1 Or Mode = 4 Then
+			If Mode = OperationMode.NEW Or Mode = OperationMode.COPY Then
 				Sg("TOUROKU_H", VariantType.Long) = NOW_DATE.ToString("yyyyMMdd")
 				Sg("TOUROKU_J", VariantType.Long) = NOW_DATE.ToString("HHmmss")
 			Else
@@ -126,7 +126,7 @@ Partial Public Class frmENTRY001
 				Sg("KINYUBI", VariantType.Long) = CStr(0)
 			End If
 
-			If Me.Mode = 1 Or Me.Mode = 4 Then
+			If Me.Mode = OperationMode.NEW Or Me.Mode = OperationMode.COPY Then
 				Sql = Sg.GetInsertCommand
 			Else
 				' The row is found by the same number that was written to BUNSHO_NO above.
