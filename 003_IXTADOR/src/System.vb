@@ -540,7 +540,7 @@ Public Class ThisSystem
                     strWAREKI = adoRcs.Item("WAREKIMEI")
                     strYMD_NEXT = adoRcs.Item("SEIREKI")
 
-                    strYY = Math.Abs(CType(Mid(strYMD_NEXT, 1, 4), Integer) - CType(1, Integer) - CType(Mid(strSeireki, 1, 4), Integer))
+                    strYY = Math.Abs(CType(Mid(strYMD_NEXT, 1, 4), Integer) - 1 - CType(Mid(strSeireki, 1, 4), Integer))
                     adoRcs.Close()
                 End If
                 con.Close()
