@@ -2,7 +2,7 @@
 # Builds (when needed) and starts the program under Mono with the Japanese settings it expects.
 set -euo pipefail
 cd "$(dirname "$0")"
-[ -f 001_IRYO/src/bin/Debug/IRYO.exe ] || dotnet build 001_IRYO/src/IRYO.vbproj
-cd 001_IRYO/src/bin/Debug
+[ -f IRYO/src/bin/Debug/IRYO.exe ] || dotnet build IRYO/src/IRYO.vbproj
+cd IRYO/src/bin/Debug
 export MONO_IOMAP=all LANG=ja_JP.UTF-8 LC_ALL=ja_JP.UTF-8
 exec mono IRYO.exe "$@"
