@@ -106,7 +106,6 @@ Public Class frmImp
     Private Function fncDataSet() As Boolean
 
         Dim conIns As OleDb.OleDbConnection = IXTADOR.ThisSystem.Connect '接続文字列を取得
-        Dim conChk As OleDb.OleDbConnection = IXTADOR.ThisSystem.Connect '接続文字列を取得
 
         Dim cmdIns As OleDb.OleDbCommand
 
@@ -240,8 +239,6 @@ Public Class frmImp
             trn.Dispose()
             conIns.Close()
             conIns.Dispose()
-            conChk.Close()
-            conChk.Dispose()
             Windows.Forms.Cursor.Current = Cursors.Default
 
             lblMSG1.Visible = False
