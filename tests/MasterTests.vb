@@ -197,6 +197,12 @@ Public Class MasterTests
         Txt(frm, "txtJOB").Text = "会社員"
         Assert.True(frm.DataInsert())
         Assert.Equal("会社員", TestDb.Scalar("SELECT TK01_JOB FROM TK01_KANJYA"))
+        TestDb.Scalar("UPDATE TK01_KANJYA SET TK01_SEIBETSU = NULL")   ' stored with no sex: still found
+        Key(frm, 2)
+        Using New Dialogs
+            Assert.False(Check(frm, "txtAiteiryo_Code_Check", "0000000777", "txtCode"))
+        End Using
+        Assert.True(DirectCast(P(frm, "rbtM"), RadioButton).Checked)
 
         TestDb.Scalar("INSERT INTO TEIKYO_T (BUNSHO_NO, KANJYA_NO) VALUES (1, '0000000777'), (2, '0000000888')")
         TestDb.Scalar("INSERT INTO SINDAN_T (BUNSHO_NO, KANJYA_NO) VALUES (3, '0000000777')")

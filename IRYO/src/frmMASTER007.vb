@@ -563,7 +563,7 @@ ErrorHandler:
                 txtKana.Text = Corundum.Nz(OleDbr_My("TK01_KANA_NAME"), "")
 
                 ' Only a stored 2 selects female. Any other value, including null, selects male.
-                If Corundum.Nz(OleDbr_My("TK01_SEIBETSU"), "") = 2 Then
+                If Corundum.Nz(OleDbr_My("TK01_SEIBETSU"), "") = "2" Then
                     rbtF.Checked = True
                 Else
                     rbtM.Checked = True
