@@ -29,6 +29,8 @@ Public Class HelperTests
         Assert.Equal("Aあ", LeftB("Aあい", 3))
         Assert.Equal("あ", MidB("Aあい", 2, 2))
         Assert.Equal("あい", MidB("Aあい", 2))
+        Assert.Equal("DE", MidB("ABCDE", 4, 3))
+        Assert.Equal("CDE", MidB("ABCDE", 3, 10))
         Assert.Equal("い", RightB("Aあい", 2))
     End Sub
 

@@ -123,14 +123,13 @@ Public Module Corundum
 
         msb = ae.GetBytes(stTarget)
 
-        ' If the whole string fits in iByteSize bytes, it is returned unchanged and iStart is not
-        ' applied.
-        If LenB(stTarget) > iByteSize Then
+        ' If the rest of the string from iStart fits in iByteSize bytes, that rest is returned.
+        If LenB(stTarget) - iStart + 1 > iByteSize Then
             ' Example: "あいう" (6 bytes) with iStart 3 and size 2 gives "い". A cut through a 2-byte
             ' character does not decode back to that character.
             Return ae.GetString(msb, iStart - 1, iByteSize)
         Else
-            Return stTarget
+            Return MidB(stTarget, iStart)
         End If
 
 
