@@ -128,6 +128,14 @@ Public Class LetterTests
         Run(frm, "lstMST_DoubleClick", frm.lstMST, EventArgs.Empty)
         Assert.Equal("高血圧症" & Environment.NewLine & "(本態性)", IRYO.modPub.g_Text)
         Assert.Equal("糖尿病", TestDb.Scalar("SELECT 内容 FROM M_病名 WHERE 連番 = 2"))
+
+        ' A column that refuses an over-long entry fails the rewrite on close: the table keeps its rows.
+        TestDb.Scalar("CREATE TRIGGER 長さ BEFORE INSERT ON M_病名 WHEN length(NEW.内容) > 255 BEGIN SELECT RAISE(ABORT, '255'); END")
+        frm = New IRYO.frmMST
+        frm.Show()
+        frm.lstMST.Items.Add(New String("あ"c, 300))
+        Assert.ThrowsAny(Of Exception)(Sub() frm.Close())
+        Assert.Equal(2L, TestDb.Scalar("SELECT COUNT(*) FROM M_病名"))
     End Sub
 
     <Fact>

@@ -16,8 +16,8 @@ Public Class frmMST
             g_Text = ""
         End If
         ' The table is emptied and rewritten from the list on every close, which is what saves
-        ' reordering and deletions. Removing either call loses those edits or duplicates rows.
-        DataDelete()
+        ' reordering and deletions. subToroku does both in one transaction, so a failed insert
+        ' leaves the table as it was.
         subToroku()
     End Sub
     '*****************************************************************
@@ -97,7 +97,6 @@ End Sub
         End If
 
         '全削除してから
-        Call DataDelete()
         '再度登録します。
         Call subToroku()
 
@@ -292,21 +291,32 @@ End Sub
         cmd.Connection = tran.Connection
         cmd.Transaction = tran
 
-        For i = 0 To lstMST.Items.Count - 1
-            ' num starts at 0, so rows are numbered 1 to Count in list order, with no gaps.
-            num = num + 1
-
-            SQL = New SQLGenerater(strTblName)
-
-            Message.Clear()
-            SQL.Clear()
-            SQL("連番", VariantType.Long) = num
-            SQL("内容", VariantType.String) = lstMST.Items(i)
-            strSQL = SQL.GetInsertCommand
-            cmd.CommandText = strSQL
+        Try
+            '全削除してから同じトランザクションで登録し直す
+            cmd.CommandText = "DELETE FROM " & strTblName
             cmd.ExecuteNonQuery()
 
-        Next
+            For i = 0 To lstMST.Items.Count - 1
+                ' num starts at 0, so rows are numbered 1 to Count in list order, with no gaps.
+                num = num + 1
+
+                SQL = New SQLGenerater(strTblName)
+
+                Message.Clear()
+                SQL.Clear()
+                SQL("連番", VariantType.Long) = num
+                SQL("内容", VariantType.String) = lstMST.Items(i)
+                strSQL = SQL.GetInsertCommand
+                cmd.CommandText = strSQL
+                cmd.ExecuteNonQuery()
+
+            Next
+        Catch
+            ' A failed insert takes the delete back with it, so the table keeps its rows.
+            tran.Rollback()
+            con.Close()
+            Throw
+        End Try
         tran.Commit()
         tran.Dispose()
         con.Close()
