@@ -150,6 +150,14 @@ Public Class DbTests
         Assert.Equal("9", LoginInfo.OperatorKengen)
         Assert.True(LoginInfo.DoctorOutPut)
         Assert.True(LoginInfo.OperatorMsterOK)
+        ' The code is a setting: another code written to the INI is the administrator's.
+        CIni.WritePrivateProfileString("LOGIN", "AdminOpratorCD", "A1", ThisSystem.Ini.FileName)
+        Try
+            Login.start("A1")
+            Assert.False(Login.NoData)
+        Finally
+            CIni.WritePrivateProfileString("LOGIN", "AdminOpratorCD", "123456789", ThisSystem.Ini.FileName)
+        End Try
     End Sub
 
     <Fact>

@@ -3,8 +3,17 @@ Imports System.Data.OleDb
 Public Class Login
     '管理者ログインの場合
     Public Shared NoData As Boolean '入力されたコードの存在可否
-    Public Const AdminOpratorCD As String = "123456789"
-    Public Const AdminOpratorPwd As String = "demo"
+    ' The administrator's code and password come from the LOGIN section of the INI file.
+    Public Shared ReadOnly Property AdminOpratorCD() As String
+        Get
+            Return DorvaVex.CIni.Read("LOGIN", "AdminOpratorCD", ThisSystem.Ini.FileName)
+        End Get
+    End Property
+    Public Shared ReadOnly Property AdminOpratorPwd() As String
+        Get
+            Return DorvaVex.CIni.Read("LOGIN", "AdminOpratorPwd", ThisSystem.Ini.FileName)
+        End Get
+    End Property
 
     Public Shared Sub start(ByVal OpratorCD As String)
         LoginInfo_Set(OpratorCD)
